@@ -1,0 +1,3 @@
+Partial Class CompanyDataSet
+
+End Class

@@ -1,0 +1,2 @@
+Partial Class PolyfoamListingReportDataSet
+End Class

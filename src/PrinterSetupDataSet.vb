@@ -1,0 +1,6 @@
+Partial Class PrinterSetupDataSet
+    Partial Class PrinterSetupDataTable
+
+    End Class
+
+End Class
