@@ -1,0 +1,39 @@
+''' <summary>
+''' Typed report CutSheetReport2; its layout would come from the embedded CutSheetReport2.rpt, which the Crystal
+''' stand-in does not read (it renders text objects and data rows as plain text).
+''' </summary>
+Public Class CutSheetReport2
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+
+    Public Sub New()
+        MyBase.New
+    End Sub
+
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "CutSheetReport2.rpt"
+        End Get
+        Set(ByVal value As String)
+            ' Do nothing
+        End Set
+    End Property
+
+    Public Overrides Property NewGenerator() As Boolean
+        Get
+            Return true
+        End Get
+        Set(ByVal value As Boolean)
+            ' Do nothing
+        End Set
+    End Property
+
+    Public Overrides Property FullResourceName() As String
+        Get
+            Return "EVRADEX.CutSheetReport2.rpt"
+        End Get
+        Set(ByVal value As String)
+            ' Do nothing
+        End Set
+    End Property
+
+End Class
