@@ -9,9 +9,6 @@
 ' (environment variable CRYSTAL_SPOOL, default "spool" under the current directory), in a subfolder
 ' named after PrintOptions.PrinterName. Only the members the program calls are here.
 
-Imports System.IO
-Imports System.Data
-
 Namespace CrystalDecisions.CrystalReports.Engine
 
     ''' <summary>A report: text objects, sections, a data source, print and export options.</summary>

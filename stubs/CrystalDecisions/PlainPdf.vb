@@ -2,11 +2,6 @@
 ' into a PDF with PDFsharp, wrapping long lines and adding pages as needed. The font is a TrueType
 ' file found on the machine (CRYSTAL_FONT, else DejaVu Sans, else Arial on Windows).
 
-Imports System.IO
-Imports PdfSharp.Drawing
-Imports PdfSharp.Fonts
-Imports PdfSharp.Pdf
-
 Namespace CrystalDecisions.CrystalReports.Engine
 
     Friend NotInheritable Class PlainPdf

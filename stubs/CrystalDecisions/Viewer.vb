@@ -2,8 +2,6 @@
 ' Engine.vb. It shows the plain text rendering of its ReportSource in a read-only text box, with a
 ' Print button that spools the report (PrintToPrinter) in the number of copies chosen.
 
-Imports System.Windows.Forms
-
 Namespace CrystalDecisions.Windows.Forms
 
     Public Class CrystalReportViewer
