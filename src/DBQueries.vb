@@ -136,7 +136,7 @@ Module DBQueries
             SQL = SQL + " LEFT JOIN Polyfoam Poly ON SI.POlyFoamID = Poly.ID"
             SQL = SQL + " LEFT JOIN Department Dept ON SI.DepartmentID = Dept.ID"
             SQL = SQL + " LEFT JOIN ShippingReport ON SI.ShippingReportID = ShippingReport.ID"
-            SQL = SQL + " WHERE(StyleID = @StyleID))"
+            SQL = SQL + " WHERE(S.ID = @StyleID))"
 
             cmd.CommandText = SQL
 
