@@ -19,6 +19,7 @@ Module Program
         DataFolder = Path.GetFullPath(args(1))
         SchemaFile = Path.GetFullPath(args(2))
         Directory.CreateDirectory(DataFolder)
+        SqliteFunction.RegisterFunction(GetType(GetDateFunction))
         Dim listener As New TcpListener(IPAddress.Loopback, port)
         listener.Start()
         Console.WriteLine("listening on " & port)

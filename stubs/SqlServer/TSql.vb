@@ -10,7 +10,8 @@ End Class
 
 Public Module TSql
     Private Const RO As RegexOptions = RegexOptions.IgnoreCase Or RegexOptions.Singleline
-    Public Const NowText As String = "(strftime('%Y-%m-%d %H:%M:%f','now','localtime'))"
+    Public Const NowText As String = "ss_getdate()"
+    Private Const NowDdl As String = "(strftime('%Y-%m-%d %H:%M:%f','now','localtime'))"
 
     ' Splits a batch into statements at top-level semicolons; drops comments.
     Function SplitStatements(sql As String) As List(Of String)
@@ -144,7 +145,7 @@ Public Module TSql
                    (sb.Length = 1 OrElse Not (Char.IsLetterOrDigit(sb(sb.Length - 2)) OrElse sb(sb.Length - 2) = "_"c)) Then
                     sb.Length -= 1
                 End If
-                lits.Add(sql.Substring(i, e - i))
+                lits.Add(DateLiteral(sql.Substring(i, e - i)))
                 sb.Append(ChrW(1)).Append(lits.Count - 1).Append(ChrW(2))
                 i = e
             Else
@@ -155,6 +156,15 @@ Public Module TSql
         Return sb.ToString()
     End Function
 
+    ' A date literal ('2024-01-15', '1/15/2024 10:00') is written the way datetimes are stored.
+    Private Function DateLiteral(lit As String) As String
+        Dim v = lit.Substring(1, Math.Max(0, lit.Length - 2))
+        If Not Regex.IsMatch(v, "^(\d{4}-\d{1,2}-\d{1,2}|\d{1,2}/\d{1,2}/\d{4})([ T]\d{1,2}:\d{2}(:\d{2}(\.\d{1,7})?)?( ?[AP]M)?)?$", RegexOptions.IgnoreCase) Then Return lit
+        Dim d As DateTime
+        If Not DateTime.TryParse(v, CultureInfo.GetCultureInfo("en-US"), DateTimeStyles.None, d) Then Return lit
+        Return "'" & d.ToString("yyyy-MM-dd HH:mm:ss.fff", CultureInfo.InvariantCulture) & "'"
+    End Function
+
     Private Function Unmask(s As String, lits As List(Of String)) As String
         Return Regex.Replace(s, ChrW(1) & "(\d+)" & ChrW(2), Function(m) lits(CInt(m.Groups(1).Value)))
     End Function
@@ -163,6 +173,7 @@ Public Module TSql
     Private Function TableDdl(s As String) As String
         s = Regex.Replace(s, "\[(bigint|int|smallint|tinyint|bit|real|float|datetime|smalldatetime|date|money|smallmoney|decimal|numeric|n?varchar|n?char|n?text|image|varbinary|uniqueidentifier)\]", "$1", RO)
         s = Regex.Replace(s, "\bWITH\s*\([^)]*\)", " ", RO)
+        s = Regex.Replace(s, "\bGETDATE\s*\(\s*\)", NowDdl, RO)
         Dim identity = Regex.IsMatch(s, "\bIDENTITY\b", RO)
         s = Regex.Replace(s, "\b(big|small|tiny)?int\s+IDENTITY\s*(\(\s*\d+\s*,\s*\d+\s*\))?(\s+NOT\s+NULL)?(\s+PRIMARY\s+KEY)?(\s+(NON)?CLUSTERED)?",
                           "INTEGER PRIMARY KEY AUTOINCREMENT", RO)
@@ -259,3 +270,14 @@ Public Module TSql
         Return Char.IsLetterOrDigit(c) OrElse c = "_"c OrElse c = "@"c
     End Function
 End Module
+
+' GETDATE(): local time on SQL Server's datetime grid (1/300 s), as text like every stored datetime.
+<SqliteFunction(Name:="ss_getdate", Arguments:=0, FuncType:=FunctionType.Scalar)>
+Public Class GetDateFunction
+    Inherits SqliteFunction
+    Public Overrides Function Invoke(args As Object()) As Object
+        Dim n = DateTime.Now
+        Dim t300 = Math.Round(n.TimeOfDay.Ticks * 300.0 / TimeSpan.TicksPerSecond)
+        Return n.Date.AddMilliseconds(Math.Round(t300 * 10.0 / 3.0)).ToString("yyyy-MM-dd HH:mm:ss.fff", CultureInfo.InvariantCulture)
+    End Function
+End Class
