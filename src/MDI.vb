@@ -81,6 +81,25 @@ Public Class MDI
         Return StyleID
     End Function
 
+    Private Function AskCustomerID(ByRef CustomerName As String) As Int64
+        CustomerName = InputBox("Customer name:", "Customer")
+        Dim CustomerID As Int64 = FindID("Customer", CustomerName)
+        If CustomerID = 0 Then MessageBox.Show("No customer has that name.", "Customer", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        Return CustomerID
+    End Function
+
+    Private Function AskDates(ByRef StartDate As Date, ByRef EndDate As Date) As Boolean
+        Dim StartText As String = InputBox("Start date:", "Dates", Format(Today.AddMonths(-1), "MM/dd/yyyy"))
+        Dim EndText As String = InputBox("End date:", "Dates", Format(Today, "MM/dd/yyyy"))
+        If Not IsDate(StartText) OrElse Not IsDate(EndText) Then
+            MessageBox.Show("Please enter valid dates.", "Dates", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Return False
+        End If
+        StartDate = CDate(StartText)
+        EndDate = CDate(EndText)
+        Return True
+    End Function
+
     Private Function AskPercent() As Double
         Return GetValue(InputBox("Percent change as a fraction (0.05 raises prices 5%):", "Price Change"))
     End Function
@@ -100,12 +119,8 @@ Public Class MDI
     End Sub
 
     Private Sub ChangeCustomerStylePricesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ChangeCustomerStylePricesToolStripMenuItem.Click
-        Dim CustomerID As Int64 = FindID("Customer", InputBox("Customer name:", "Change Customer Style Prices"))
-        If CustomerID = 0 Then
-            MessageBox.Show("No customer has that name.", "Customer", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            Exit Sub
-        End If
-        ChangeCustomerStylePrice(CustomerID, AskPercent())
+        Dim CustomerID As Int64 = AskCustomerID("")
+        If CustomerID <> 0 Then ChangeCustomerStylePrice(CustomerID, AskPercent())
     End Sub
 
     Private Sub ChangePartNumberPricesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ChangePartNumberPricesToolStripMenuItem.Click
@@ -146,5 +161,130 @@ Public Class MDI
 
     Private Sub LastStyleEnteredToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LastStyleEnteredToolStripMenuItem.Click
         MessageBox.Show("Last style entered: " & GetLastStyleEntered(), "Last Style Entered")
+    End Sub
+
+    Private Sub ReceivePaymentsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ReceivePaymentsToolStripMenuItem.Click
+        ShowChild(ReceivePaymentEntry)
+    End Sub
+
+    Private Sub StyleQuotesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles StyleQuotesToolStripMenuItem.Click
+        ShowChild(StyleQuotePrintScreen)
+    End Sub
+
+    Private Sub PriceChangeTrialToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PriceChangeTrialToolStripMenuItem.Click
+        ShowChild(CustomerPriceChangeTrialScreen)
+    End Sub
+
+    Private Sub StyleEditHistoryToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles StyleEditHistoryToolStripMenuItem.Click
+        Dim StyleID As Int64 = AskStyleID()
+        If StyleID <> 0 Then EditHistoryReport(StyleID)
+    End Sub
+
+    Private Sub CoilInventoryReportToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CoilInventoryReportToolStripMenuItem.Click
+        CoilInventoryRpt()
+    End Sub
+
+    Private Sub FibersToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FibersToolStripMenuItem.Click
+        ShowChild(FiberEntry)
+    End Sub
+
+    Private Sub PolyfoamToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PolyfoamToolStripMenuItem.Click
+        ShowChild(PolyfoamEntry)
+    End Sub
+
+    Private Sub VendorsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles VendorsToolStripMenuItem.Click
+        ShowChild(VendorEntry)
+    End Sub
+
+    Private Sub PlantsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PlantsToolStripMenuItem.Click
+        ShowChild(PlantEntry)
+    End Sub
+
+    Private Sub PrinterSetupToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PrinterSetupToolStripMenuItem.Click
+        ShowChild(PrinterSetup)
+    End Sub
+
+    Private Sub TermsListingToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TermsListingToolStripMenuItem.Click
+        TermsListingReportPrint()
+    End Sub
+
+    Private Sub StyleListingActiveToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles StyleListingActiveToolStripMenuItem.Click
+        StyleListingReportPrint(False, True)
+    End Sub
+
+    Private Sub StyleListingInactiveToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles StyleListingInactiveToolStripMenuItem.Click
+        StyleListingReportPrint(False, False)
+    End Sub
+
+    Private Sub StyleListingDetailActiveToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles StyleListingDetailActiveToolStripMenuItem.Click
+        StyleListingReportPrint(True, True)
+    End Sub
+
+    Private Sub StyleListingDetailInactiveToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles StyleListingDetailInactiveToolStripMenuItem.Click
+        StyleListingReportPrint(True, False)
+    End Sub
+
+    Private Sub ProductionStyleDescriptionToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ProductionStyleDescriptionToolStripMenuItem.Click
+        Dim CustomerName As String = InputBox("Customer name (leave empty for all customers):", "Production Style Description")
+        If CustomerName = "" Then
+            ProductionStyleDescriptionReportPrint()
+        Else
+            Dim CustomerID As Int64 = FindID("Customer", CustomerName)
+            If CustomerID <> 0 Then ProductionStyleDescriptionReportPrint(0, CustomerID, CustomerName)
+        End If
+    End Sub
+
+    Private Sub ShortStyleListingToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ShortStyleListingToolStripMenuItem.Click
+        StyleListingShortReportPrint()
+    End Sub
+
+    Private Sub CustomerListingToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CustomerListingToolStripMenuItem.Click
+        CustomerListingReportPrint()
+    End Sub
+
+    Private Sub FiberListingToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FiberListingToolStripMenuItem.Click
+        FiberListingReportPrint()
+    End Sub
+
+    Private Sub PolyfoamListingToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PolyfoamListingToolStripMenuItem.Click
+        PolyfoamListingReportPrint()
+    End Sub
+
+    Private Sub OpenInvoicesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OpenInvoicesToolStripMenuItem.Click
+        OpenInvoicesReportPrint()
+    End Sub
+
+    Private Sub SalesByCustomerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SalesByCustomerToolStripMenuItem.Click, SalesByCustomerDetailToolStripMenuItem.Click
+        Dim StartDate, EndDate As Date
+        If AskDates(StartDate, EndDate) Then SalesByCustomerReportPrint(sender Is SalesByCustomerDetailToolStripMenuItem, StartDate, EndDate)
+    End Sub
+
+    Private Sub SalesByCoilCushionToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SalesByCoilCushionToolStripMenuItem.Click
+        Dim StartDate, EndDate As Date
+        If AskDates(StartDate, EndDate) Then SalesByCoilCushionReportPrint(StartDate, EndDate)
+    End Sub
+
+    Private Sub CustomerSalesByStyleSummaryToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CustomerSalesByStyleSummaryToolStripMenuItem.Click
+        Dim CustomerName As String = ""
+        Dim CustomerID As Int64 = AskCustomerID(CustomerName)
+        Dim StartDate, EndDate As Date
+        If CustomerID <> 0 AndAlso AskDates(StartDate, EndDate) Then
+            CustomerSalesByStyleSummaryRpt(CustomerID, CustomerName, Format(StartDate, "MM/dd/yyyy"), Format(EndDate, "MM/dd/yyyy"))
+        End If
+    End Sub
+
+    Private Sub CustomerStyleHistoryToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CustomerStyleHistoryToolStripMenuItem.Click
+        Dim CustomerID As Int64 = AskCustomerID("")
+        If CustomerID <> 0 Then CustomerStyleHistoryRpt(CustomerID)
+    End Sub
+
+    Private Sub StylesByCustomerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles StylesByCustomerToolStripMenuItem.Click
+        Dim CustomerID As Int64 = AskCustomerID("")
+        If CustomerID <> 0 Then StyleByCustomerReportPrint(CustomerID)
+    End Sub
+
+    Private Sub PartNumbersByCustomerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PartNumbersByCustomerToolStripMenuItem.Click
+        Dim CustomerID As Int64 = AskCustomerID("")
+        If CustomerID <> 0 Then PartNumberByCustomerReportPrint(CustomerID)
     End Sub
 End Class
