@@ -23,15 +23,13 @@ Public Class MDI
 
     Private Sub MDI_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         COPYDB = ReadSetupFile()
-        If COPYDB = "" Then
-            Close()
-            Exit Sub
-        End If
+        ' ReadSetupFile has already called Application.Exit when it found no file; a form closed
+        ' inside Load cannot be shown by Application.Run, so the program ends here.
+        If COPYDB = "" Then End
         OpenConnections()
         If Not Login(InputBox("User Name:", "EVRADEX Login"), InputBox("Password:", "EVRADEX Login")) Then
             MessageBox.Show("Invalid user name or password.", "Login Refused", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            Close()
-            Exit Sub
+            End
         End If
         LoadCompanySetup()
         Text = "EVRADEX - " & COMPANYNAME1 & " (" & COPYDB & ")"
