@@ -114,8 +114,8 @@ Public Class LoadSheetEntryEdit
             Dim reader As SqlDataReader = cmd.ExecuteReader()
             If reader.Read Then
                 txtOrderID.Text = reader.Item("ID")
-                txtCustomer.Text = reader.Item("CustomerName")
-                txtPurchaseOrder.Text = reader.Item("CustomerPurchaseOrder")
+                txtCustomer.Text = reader.Item("CustomerName").ToString
+                txtPurchaseOrder.Text = reader.Item("CustomerPurchaseOrder").ToString
                 txtOrderDate.Text = reader.Item("OrderDate")
                 txtDeliveryDate.Text = reader.Item("DeliveryDate")
             End If

@@ -11,6 +11,7 @@ Partial Public Class OrderEntry
 
         OrdersTableAdapter.FillByID(OrdersDataSet.Orders, ID)
         OrdersItemsTableAdapter.FillByID(OrdersDataSet.OrdersItems, ID)
+        BindItemsGrid()
         ' Marks the freshly filled rows as unchanged so HasChanges stays False and closing or
         ' starting a new order right after loading does not prompt to save.
         OrdersDataSet.AcceptChanges()
@@ -39,11 +40,22 @@ Partial Public Class OrderEntry
 
         'Add a new order to the Binding Source
         OrdersBindingSource.AddNew()
+        BindItemsGrid()
 
         'Clear the selection
         CustomerIDComboBox.SelectedIndex = -1
 
         CustomerIDComboBox.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' Mono's BindingSource drops a relation DataMember set while its parent is initializing, so the
+    ''' items grid is bound to the order's lines again once the order row is there.
+    ''' </summary>
+    Private Sub BindItemsGrid()
+        OrdersItemsDataGridView.DataSource = Nothing
+        OrdersItemsBindingSource.DataMember = "FK_Orders_OrdersItems"
+        OrdersItemsDataGridView.DataSource = OrdersItemsBindingSource
     End Sub
 
     Private Function SaveOrder() As Boolean
@@ -118,6 +130,9 @@ Partial Public Class OrderEntry
         ' The integer is converted to the text "0", giving a zero upcharge rate until the user
         ' changes it.
         txtUpchargeRate.Text = 0
+
+        ' Mono's BindingSource drops a relation DataMember set while its parent is initializing.
+        CustomerShipToBindingSource.DataMember = "FK_Customer_CustomerShipTo"
 
         'Load the terms here instead of in the constructor
         'because the constructor for this form was messing up the VS designer

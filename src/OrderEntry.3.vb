@@ -201,7 +201,7 @@ Partial Public Class OrderEntry
 
   Private Sub LoadCustomerInfo(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
         CustomerIDComboBox.SelectedIndexChanged
-    If CustomerIDComboBox.Text <> "" Then
+    If CustomerIDComboBox.Text <> "" AndAlso OrdersBindingSource.Current IsNot Nothing Then
       Dim CustomerInfo As CustomerDataSet.CustomerRow = _
         CustomerDataSet.Customer.FindByID(CLng(CustomerIDComboBox.SelectedValue))
 

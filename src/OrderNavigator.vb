@@ -14,6 +14,10 @@ Public Class OrderNavigator
         ' appear.
         Me.OrdersTableAdapter.FillByOrderDate(Me.OrderNavigatorDataSet.Orders, dtStart.Value, dtEnd.Value)
         Me.OrdersItemsTableAdapter.FillByOrderDate(Me.OrderNavigatorDataSet.OrdersItems, dtStart.Value, dtEnd.Value)
+        ' Mono's BindingSource drops a relation DataMember set while its parent is initializing.
+        OrdersItemsDataGridView.DataSource = Nothing
+        OrdersItemsBindingSource.DataMember = "FK_Orders_OrdersItems"
+        OrdersItemsDataGridView.DataSource = OrdersItemsBindingSource
     End Sub
 
     Private Sub OrdersDataGridView_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles OrdersDataGridView.CellClick
