@@ -161,6 +161,19 @@ Public Class MDI
         MessageBox.Show("Last style entered: " & GetLastStyleEntered(), "Last Style Entered")
     End Sub
 
+    Private Sub OrderNavigatorToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OrderNavigatorToolStripMenuItem.Click
+        ShowChild(OrderNavigator)
+    End Sub
+
+    Private Sub NewOrderToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NewOrderToolStripMenuItem.Click
+        ShowChild(OrderEntry)
+        OrderEntry.NewOrder()
+    End Sub
+
+    Private Sub TransferInvoicesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TransferInvoicesToolStripMenuItem.Click
+        ShowChild(TransferInvoicesToQBNavigator)
+    End Sub
+
     Private Sub ReceivePaymentsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ReceivePaymentsToolStripMenuItem.Click
         ShowChild(ReceivePaymentEntry)
     End Sub
