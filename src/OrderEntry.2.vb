@@ -67,6 +67,15 @@ Partial Public Class OrderEntry
             'Everything checks out, save the Order.
             Validate()
 
+            ' Mono's EndEdit does not take the bound boxes' values (ship-to, totals) as .NET's does,
+            ' nor parse amounts such as "$1,234.50" (.NET parses them with NumberStyles.Any).
+            For Each Bound As Binding In OrdersBindingSource.CurrencyManager.Bindings
+                Try
+                    Bound.WriteValue()
+                Catch ex As ArgumentException
+                    OrdersBindingSource.Current(Bound.BindingMemberInfo.BindingField) = Double.Parse(Bound.Control.Text, Globalization.NumberStyles.Any)
+                End Try
+            Next
             OrdersBindingSource.EndEdit()
             OrdersItemsBindingSource.EndEdit()
 
@@ -74,6 +83,8 @@ Partial Public Class OrderEntry
             ' pending in the current rows so Update sees it.
             OrdersTableAdapter.Update(OrdersDataSet.Orders)
             OrdersItemsTableAdapter.Update(OrdersDataSet.OrdersItems)
+            ' Mono's bindings miss the new order ID the insert brought back; this shows it.
+            IDTextBox.DataBindings("Text").ReadValue()
 
             ' Re-enabled only after a successful save, undoing the disable in NewOrder.
             btnNew.Enabled = True

@@ -1,35 +1,4 @@
 Public Class SetupScreensTests
-    ''' <summary>Runs Action and closes every message box it shows, returning their texts.</summary>
-    Private Shared Function MessagesWhile(Action As Action) As List(Of String)
-        Dim Seen As New List(Of String)
-        Dim Closer As New Timer With {.Interval = 50}
-        AddHandler Closer.Tick,
-            Sub()
-                For Each Box As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                    If Box.GetType().Name = "MessageBoxForm" Then
-                        Seen.Add(CStr(Box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Box)))
-                        Box.Close()
-                    End If
-                Next
-            End Sub
-        Closer.Start()
-        Try
-            Action()
-        Finally
-            Closer.Stop()
-            Closer.Dispose()
-        End Try
-        Return Seen
-    End Function
-
-    ''' <summary>Puts Value in the box and commits its bindings, as leaving the box does.</summary>
-    Private Shared Sub Enter(Box As Control, Value As Object)
-        If TypeOf Box Is ComboBox Then CType(Box, ComboBox).SelectedValue = Value Else Box.Text = CStr(Value)
-        For Each Bound As Binding In Box.DataBindings
-            Bound.WriteValue()
-        Next
-    End Sub
-
     Private Shared ReadOnly Property Viewer As CrystalDecisions.Windows.Forms.CrystalReportViewer
         Get
             Return Global.EVRADEX.My.MyProject.Forms.ReportViewer.CrystalReportViewer1
