@@ -376,7 +376,8 @@ Partial Public Class OrderEntry
         Me.OrdersItemsDataGridView.CurrentCell.Selected = False
         ' After the reload, the moved item sits one row higher, so selection follows it there.
         Me.OrdersItemsDataGridView.Rows(CInt(CurrentRow - 1)).Cells(2).Selected = True
-        Me.OrdersItemsDataGridView.CurrentCell = Me.OrdersItemsDataGridView.SelectedCells(2)
+        ' Mono's full-row grid does not select the whole row for one cell, so the cell is named.
+        Me.OrdersItemsDataGridView.CurrentCell = Me.OrdersItemsDataGridView.Rows(CInt(CurrentRow - 1)).Cells(2)
       End If
     End If
   End Sub
@@ -394,7 +395,8 @@ Partial Public Class OrderEntry
         OrdersItemsTableAdapter.FillByID(OrdersDataSet.OrdersItems, CLng(IDTextBox.Text))
         Me.OrdersItemsDataGridView.CurrentCell.Selected = False
         Me.OrdersItemsDataGridView.Rows(CInt(CurrentRow + 1)).Cells(2).Selected = True
-        Me.OrdersItemsDataGridView.CurrentCell = Me.OrdersItemsDataGridView.SelectedCells(2)
+        ' Mono's full-row grid does not select the whole row for one cell, so the cell is named.
+        Me.OrdersItemsDataGridView.CurrentCell = Me.OrdersItemsDataGridView.Rows(CInt(CurrentRow + 1)).Cells(2)
       End If
     End If
   End Sub

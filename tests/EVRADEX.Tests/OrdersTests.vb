@@ -25,6 +25,41 @@ Public Class OrdersTests
         Return Style
     End Function
 
+    ''' <summary>An open order of the styles' items, Quantity 2 each, written as OrderEntry saves one.</summary>
+    Private Shared Function NewOrder(CustomerID As Int64, OrderDate As Date, ParamArray StyleIDs() As Int64) As Int64
+        Dim Order As Int64 = Insert("INSERT INTO Orders (CustomerID, OrderDate, DeliveryDate, TermsID, Status, Subtotal, Freight, Misc, Upcharge, Total, TotalCost, AmountPaid, BillTo, ShipTo, EnteredBy, EnteredDate, TransferredToQB) " &
+            "SELECT ID, @p1, @p1, TermsID, 'Open', 0, 0, 0, 0, 0, 0, 0, Name, 'Acme Dock 2', 'admin', @p1, 0 FROM Customer WHERE ID = @p0", CustomerID, OrderDate)
+        For Each Style As Int64 In StyleIDs
+            Scalar("INSERT INTO OrdersItems (OrderID, ItemNumber, StyleName, Line, ItemID, ItemName, Quantity, QtyPerSet, PriceEach, PriceExt, CostEach, CostExt, Memo) " &
+                "SELECT @p0, (SELECT COUNT(*) FROM OrdersItems WHERE OrderID = @p0) + 1, Style.Name, 'L1', StyleItems.ID, StyleItems.Name, 2, StyleItems.Qty, StyleItems.Price, StyleItems.Price * StyleItems.Qty * 2, 1, 2, 'rush' " &
+                "FROM StyleItems JOIN Style ON Style.ID = StyleItems.StyleID WHERE Style.ID = @p1", Order, Style)
+        Next
+        Scalar("UPDATE Orders SET Subtotal = (SELECT SUM(PriceExt) FROM OrdersItems WHERE OrderID = @p0), Total = (SELECT SUM(PriceExt) FROM OrdersItems WHERE OrderID = @p0) WHERE ID = @p0", Order)
+        Return Order
+    End Function
+
+    ''' <summary>Runs a form's own event handler, as the event it handles does.</summary>
+    Private Shared Sub Raise(Form As Form, Handler As String, Args As EventArgs)
+        Form.GetType().GetMethod(Handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Form, {Form, Args})
+    End Sub
+
+    ''' <summary>The order navigator as the main window's menu opens it.</summary>
+    Private Shared Function OpenNavigator() As Global.EVRADEX.OrderNavigator
+        ShowMainWindow()
+        Main.OrderNavigatorToolStripMenuItem.PerformClick()
+        Return Forms.OrderNavigator
+    End Function
+
+    ''' <summary>Makes the navigator's row of the order the current one.</summary>
+    Private Shared Sub SelectOrder(Navigator As Global.EVRADEX.OrderNavigator, OrderID As Int64)
+        Dim Row As DataGridViewRow = Navigator.OrdersDataGridView.Rows.Cast(Of DataGridViewRow)().Single(Function(r) Not r.IsNewRow AndAlso CLng(r.Cells(0).Value) = OrderID)
+        Navigator.OrdersDataGridView.CurrentCell = Row.Cells(1)
+    End Sub
+
+    Private Shared Function ListedOrders(Navigator As Global.EVRADEX.OrderNavigator) As Int64()
+        Return Navigator.OrdersDataGridView.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CLng(r.Cells(0).Value)).OrderBy(Function(id) id).ToArray()
+    End Function
+
     <Fact>
     Public Sub NewOrderFromTheMenuSavesItsPricedItemsAndTakesTheCoilsOffInventory()
         UseNewDatabase()
@@ -61,5 +96,190 @@ Public Class OrdersTests
         Assert.Equal({75.0, 32.0}, Items.Rows.Cast(Of DataRow)().Select(Function(Row) CDbl(Row("PriceExt"))))
         Assert.Equal(94.0, CDbl(Scalar("SELECT Qty FROM CoilInventory WHERE Name = 'Coil Seat'")))
         Assert.Equal(6.0, CDbl(Scalar("SELECT Qty FROM CoilInventoryOrderLog WHERE OrderID = @p0", Order("ID"))))
+    End Sub
+
+    <Fact>
+    Public Sub SavingANewOrderWithoutCustomerOrShipToIsRefused()
+        UseNewDatabase()
+        Dim ShipTo As Int64
+        Dim Customer As Int64 = NewCustomer(ShipTo)
+        ShowMainWindow()
+        Main.NewOrderToolStripMenuItem.PerformClick()
+        Using Screen As Global.EVRADEX.OrderEntry = Forms.OrderEntry
+            Const Refusal As String = "You must select a Customer and Ship To before saving the Order."
+            Assert.Equal(Refusal, MessagesWhile(Sub() Screen.btnSave.PerformClick()).Single())
+            Screen.CustomerIDComboBox.SelectedValue = Customer
+            Assert.Equal(Refusal, MessagesWhile(Sub() Screen.btnSave.PerformClick()).Single())
+        End Using
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM Orders")))
+    End Sub
+
+    <Fact>
+    Public Sub AnOrderOpenedFromTheNavigatorMovesALineUp()
+        UseNewDatabase()
+        Dim ShipTo As Int64
+        Dim Customer As Int64 = NewCustomer(ShipTo)
+        Dim Order As Int64 = NewOrder(Customer, Now, NewStyle(Customer, "Sofa 100", "Seat", 10, 1, False), NewStyle(Customer, "Chair 200", "Back", 5, 1, False))
+        Using Navigator As Global.EVRADEX.OrderNavigator = OpenNavigator()
+            SelectOrder(Navigator, Order)
+            Raise(Navigator, "OrdersDataGridView_CellDoubleClick", New DataGridViewCellEventArgs(1, Navigator.OrdersDataGridView.CurrentRow.Index))
+            Using Screen As Global.EVRADEX.OrderEntry = Forms.OrderEntry
+                Assert.Equal(CStr(Order), Screen.IDTextBox.Text)
+                Dim Grid As DataGridView = Screen.OrdersItemsDataGridView
+                Assert.Equal({"Sofa 100", "Chair 200"}, Grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(3).Value)))
+                Grid.CurrentCell = Grid.Rows(1).Cells(2)
+                Grid.Rows(1).Selected = True
+                Assert.Empty(MessagesWhile(Sub() Screen.btnUp.PerformClick()))
+                Assert.Equal("Chair 200", Grid.Rows(0).Cells(3).Value)
+            End Using
+        End Using
+        Assert.Equal({"Chair 200", "Sofa 100"}, Table("SELECT StyleName FROM OrdersItems WHERE OrderID = @p0 ORDER BY ItemNumber", Order).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))))
+    End Sub
+
+    <Fact>
+    Public Sub TheNavigatorListsTheOrdersOfItsDateRangeAndStyle()
+        UseNewDatabase()
+        Dim ShipTo As Int64
+        Dim Customer As Int64 = NewCustomer(ShipTo)
+        Dim Sofa As Int64 = NewStyle(Customer, "Sofa 100", "Seat", 10, 1, False)
+        Dim Chair As Int64 = NewStyle(Customer, "Chair 200", "Back", 5, 1, False)
+        Dim SofaToday As Int64 = NewOrder(Customer, Now, Sofa)
+        Dim ChairToday As Int64 = NewOrder(Customer, Now, Chair)
+        Dim ChairLastMonth As Int64 = NewOrder(Customer, Now.AddDays(-30), Chair)
+        Using Navigator As Global.EVRADEX.OrderNavigator = OpenNavigator()
+            Assert.Equal({SofaToday, ChairToday}, ListedOrders(Navigator))
+            Navigator.cmbStyle.Text = "Chair 200"
+            Navigator.btnRefresh.PerformClick()
+            Assert.Equal({ChairToday}, ListedOrders(Navigator))
+            Navigator.dtStart.Value = Now.AddDays(-40)
+            Navigator.btnRefresh.PerformClick()
+            Assert.Equal({ChairToday, ChairLastMonth}, ListedOrders(Navigator))
+            Navigator.cmbStyle.Text = ""
+            Navigator.btnRefresh.PerformClick()
+            Assert.Equal({SofaToday, ChairToday, ChairLastMonth}, ListedOrders(Navigator))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheNavigatorClosesAndDeletesAnOrderOnlyWhenAnsweredYes()
+        UseNewDatabase()
+        Dim ShipTo As Int64
+        Dim Customer As Int64 = NewCustomer(ShipTo)
+        Dim Order As Int64 = NewOrder(Customer, Now, NewStyle(Customer, "Sofa 100", "Coil Seat", 10, 2, True))
+        Global.EVRADEX.CoilCushionsAddOrder(Order)
+        Using Navigator As Global.EVRADEX.OrderNavigator = OpenNavigator()
+            SelectOrder(Navigator, Order)
+            Dim Shown As List(Of String) = MessagesWhile(Sub() Navigator.btnCloseOrder.PerformClick(), DialogResult.No)
+            Assert.Equal("Are you sure you want to close the selected Order?", Shown.Single())
+            Assert.Equal("Open", Scalar("SELECT Status FROM Orders WHERE ID = @p0", Order))
+            MessagesWhile(Sub() Navigator.btnCloseOrder.PerformClick(), DialogResult.Yes)
+            Assert.Equal("Closed", Scalar("SELECT Status FROM Orders WHERE ID = @p0", Order))
+
+            SelectOrder(Navigator, Order)
+            MessagesWhile(Sub() Navigator.btnDeleteOrder.PerformClick(), DialogResult.No)
+            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM Orders")))
+            Shown = MessagesWhile(Sub() Navigator.btnDeleteOrder.PerformClick(), DialogResult.Yes)
+            Assert.StartsWith("Are you sure you want to DELETE the selected Order?", Shown.Single())
+            Assert.Empty(ListedOrders(Navigator))
+        End Using
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM Orders")))
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM OrdersItems")))
+        Assert.Equal(0.0, CDbl(Scalar("SELECT Qty FROM CoilInventory WHERE Name = 'Coil Seat'")))
+    End Sub
+
+    <Fact>
+    Public Sub ALoadSheetIsSavedNewThenEditedWithItsLoadedItems()
+        UseNewDatabase()
+        Dim ShipTo As Int64
+        Dim Customer As Int64 = NewCustomer(ShipTo)
+        Dim Order As Int64 = NewOrder(Customer, Now, NewStyle(Customer, "Sofa 100", "Seat", 10, 1, False), NewStyle(Customer, "Chair 200", "Back", 5, 1, False))
+        Dim Loaded = Function() String.Join(",", Table("SELECT OrderItemNumber, Quantity FROM LoadSheetItems ORDER BY OrderItemNumber").Rows.Cast(Of DataRow)().Select(Function(r) r(0) & ":" & r(1)))
+        Using Navigator As Global.EVRADEX.OrderNavigator = OpenNavigator()
+            SelectOrder(Navigator, Order)
+            Navigator.btnLoadSheet.PerformClick()
+            Using Sheet As Global.EVRADEX.LoadSheetEntryEdit = Forms.LoadSheetEntryEdit
+                Assert.Equal("1", Sheet.txtLoadNumber.Text)
+                Sheet.txtTrailerNumber.Text = "TR-7"
+                Sheet.dgItems.Rows(0).Cells(6).Value = "2"
+                Assert.Empty(MessagesWhile(Sub() Sheet.btnSave.PerformClick()))
+            End Using
+            Dim Saved As DataRow = Table("SELECT * FROM LoadSheet").Rows.Cast(Of DataRow)().Single()
+            Assert.Equal(Order, CLng(Saved("OrderID")))
+            Assert.Equal("TR-7", Saved("TrailerNumber"))
+            Assert.Equal(1L, CLng(Saved("LoadNumber")))
+            Assert.Equal("1:2", Loaded())
+
+            Raise(Navigator, "OrdersDataGridView_CellClick", New DataGridViewCellEventArgs(1, Navigator.OrdersDataGridView.CurrentRow.Index))
+            Assert.Equal(1, Navigator.dgLoadSheets.Rows.Count)
+            Raise(Navigator, "dgLoadSheets_CellDoubleClick", New DataGridViewCellEventArgs(1, 0))
+            Using Sheet As Global.EVRADEX.LoadSheetEntryEdit = Forms.LoadSheetEntryEdit
+                Assert.Equal("TR-7", Sheet.txtTrailerNumber.Text)
+                Assert.Equal(2.0, CDbl(Sheet.dgItems.Rows(0).Cells(6).Value))
+                Sheet.txtTrailerNumber.Text = "TR-8"
+                Sheet.dgItems.Rows(0).Cells(6).Value = ""
+                Sheet.dgItems.Rows(1).Cells(6).Value = "1"
+                Assert.Empty(MessagesWhile(Sub() Sheet.btnSave.PerformClick()))
+            End Using
+        End Using
+        Assert.Equal("TR-8", Table("SELECT TrailerNumber FROM LoadSheet").Rows.Cast(Of DataRow)().Single()(0))
+        Assert.Equal("2:1", Loaded())
+    End Sub
+
+    <Fact>
+    Public Sub OrderPaperworkAsPdfsIsMergedIntoTheOrdersReportsFile()
+        UseNewDatabase()
+        Insert("INSERT INTO PrinterSetup (PCName, CSAllQty, CSCushionQty, CSGlueQty, CSFiberQty, CSPartsQty, PSCushionQty, PSPartsQty, SFCushionQty, SFPartsQty, LFiberQty, LPartsQty, LGlueQty, InvoiceQty) VALUES (@p0, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1)", My.Computer.Name)
+        Dim ShipTo As Int64
+        Dim Customer As Int64 = NewCustomer(ShipTo)
+        Dim Order As Int64 = NewOrder(Customer, Now, NewStyle(Customer, "Sofa 100", "Seat", 10, 1, False))
+        Using Navigator As Global.EVRADEX.OrderNavigator = OpenNavigator()
+            SelectOrder(Navigator, Order)
+            Navigator.btnPrint.PerformClick()
+            Assert.False(Navigator.Enabled)
+            Dim Screen As Global.EVRADEX.OrderPrintScreen = Forms.OrderPrintScreen
+            Screen.btnUncheck.PerformClick()
+            Screen.btnCheckPDF.PerformClick()
+            Assert.Empty(MessagesWhile(Sub() Screen.btnPrint.PerformClick()))
+            Assert.True(Screen.IsDisposed)
+            Assert.True(Navigator.Enabled)
+        End Using
+        Dim Merged As String = Main.PDFLOCATION & Order & "-Reports.pdf"
+        Assert.Equal({Merged}, IO.Directory.GetFiles(Main.PDFLOCATION))
+        Using Pdf = PdfSharp.Pdf.IO.PdfReader.Open(Merged, PdfSharp.Pdf.IO.PdfDocumentOpenMode.Import)
+            Assert.True(Pdf.PageCount >= 3, Pdf.PageCount & " pages")
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TransferringAnInvoiceWritesItToTheOutboxAndDropsItFromTheList()
+        UseNewDatabase()
+        Dim ShipTo As Int64
+        Dim Customer As Int64 = NewCustomer(ShipTo)
+        Dim Style As Int64 = NewStyle(Customer, "Sofa 100", "Seat", 12.25, 2, False)
+        Dim Order As Int64 = NewOrder(Customer, New Date(2024, 3, 5), Style)
+        Dim Other As Int64 = NewOrder(Customer, New Date(2024, 3, 6), Style)
+        Dim Outbox As String = IO.Path.Combine(Environment.GetEnvironmentVariable("IBIZQB_OUTBOX"), "invoices.txt")
+        Dim Before As Integer = If(IO.File.Exists(Outbox), IO.File.ReadAllText(Outbox).Length, 0)
+        ShowMainWindow()
+        Main.TransferInvoicesToolStripMenuItem.PerformClick()
+        Using Screen As Global.EVRADEX.TransferInvoicesToQBNavigator = Forms.TransferInvoicesToQBNavigator
+            Dim Grid As DataGridView = Screen.OrdersDataGridView
+            Dim Listed = Function() Grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CLng(r.Cells(1).Value)).OrderBy(Function(id) id).ToArray()
+            Assert.Equal({Order, Other}, Listed())
+            Grid.Rows.Cast(Of DataGridViewRow)().Single(Function(r) Not r.IsNewRow AndAlso CLng(r.Cells(1).Value) = Order).Cells(0).Value = True
+            Assert.Empty(MessagesWhile(Sub() Screen.btnTxfr.PerformClick()))
+            Assert.Equal({Other}, Listed())
+            Screen.chkShowAll.Checked = True
+            Screen.btnRefresh.PerformClick()
+            Assert.Equal({Order, Other}, Listed())
+        End Using
+        Assert.True(CBool(Scalar("SELECT TransferredToQB FROM Orders WHERE ID = @p0", Order)))
+        Assert.False(CBool(Scalar("SELECT TransferredToQB FROM Orders WHERE ID = @p0", Other)))
+        Dim Sent As String = IO.File.ReadAllText(Outbox).Substring(Before).Replace(vbCr, "")
+        Assert.Contains("RefNumber=" & Order & vbLf, Sent)
+        Assert.Contains("CustomerName=Acme Furniture" & vbLf, Sent)
+        Assert.Contains("TransactionDate=03/05/2024" & vbLf, Sent)
+        Assert.Contains("|1|4900|", Sent)
+        Assert.DoesNotContain("RefNumber=" & Other & vbLf, Sent)
     End Sub
 End Class
