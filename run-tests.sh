@@ -14,7 +14,7 @@ trap 'kill $SERVER 2>/dev/null; rm -rf "$DATA"' EXIT
 for i in $(seq 1 100); do grep -q "listening" "$DATA/sqlserver.log" && break; sleep 0.2; done
 
 RUNNER=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
-export EVRADEX_SQL_PORT=$PORT MONO_IOMAP=all HOME="$DATA/home" IBIZQB_OUTBOX="$DATA/qb-outbox" CRYSTAL_SPOOL="$DATA/spool"
+export LANG=en_US.UTF-8 EVRADEX_SQL_PORT=$PORT MONO_IOMAP=all HOME="$DATA/home" IBIZQB_OUTBOX="$DATA/qb-outbox" CRYSTAL_SPOOL="$DATA/spool"
 mkdir -p "$HOME"
 timeout 1500 xvfb-run -a mono "$RUNNER" tests/EVRADEX.Tests/bin/Debug/net48/EVRADEX.Tests.dll \
   -noappdomain -parallel none -noshadow -xml "$DATA/results.xml" "$@"

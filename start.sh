@@ -10,4 +10,5 @@ if ! (exec 3<>/dev/tcp/127.0.0.1/14330) 2>/dev/null; then
   nohup mono stubs/SqlServer/bin/Debug/net48/SqlServer.exe 14330 .data/db src/Database/EVRADEX.sql > .data/sqlserver.log 2>&1 &
   for i in $(seq 1 100); do grep -q "listening" .data/sqlserver.log && break; sleep 0.2; done
 fi
-MONO_IOMAP=all exec mono src/bin/Debug/net48/EVRADEX.exe
+# The screens show and read amounts in US dollars.
+LANG=en_US.UTF-8 MONO_IOMAP=all exec mono src/bin/Debug/net48/EVRADEX.exe

@@ -176,9 +176,8 @@ CREATE TABLE [dbo].[Orders] (
 )
 GO
 CREATE TABLE [dbo].[OrdersItems] (
-    [ID] bigint IDENTITY(1,1) NOT NULL PRIMARY KEY,
-    [OrderID] bigint NULL,
-    [ItemNumber] bigint NULL,
+    [OrderID] bigint NOT NULL,
+    [ItemNumber] bigint NOT NULL,
     [StyleName] varchar(250) NULL,
     [Line] varchar(50) NULL,
     [ItemID] bigint NULL,
@@ -189,7 +188,8 @@ CREATE TABLE [dbo].[OrdersItems] (
     [PriceExt] float NULL,
     [CostEach] float NULL,
     [CostExt] float NULL,
-    [Memo] varchar(250) NULL
+    [Memo] varchar(250) NULL,
+    PRIMARY KEY ([OrderID], [ItemNumber])
 )
 GO
 CREATE TABLE [dbo].[Style] (

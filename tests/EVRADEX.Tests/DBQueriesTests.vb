@@ -7,9 +7,9 @@ Public Class DBQueriesTests
         Return Insert("INSERT INTO StyleItems (StyleID, Name, Price, Qty, CustomerPartNumber, CoilCushion) VALUES (@p0, @p1, @p2, @p3, @p4, @p5)", StyleID, Name, Price, Qty, PartNumber, CoilCushion)
     End Function
 
-    Private Shared Function NewOrderLine(OrderID As Int64, ItemID As Int64, ItemNumber As Integer, Quantity As Double, Optional QtyPerSet As Double = 1) As Int64
-        Return Insert("INSERT INTO OrdersItems (OrderID, ItemID, ItemNumber, Quantity, QtyPerSet, PriceEach, PriceExt) VALUES (@p0, @p1, @p2, @p3, @p4, 5, 10)", OrderID, ItemID, ItemNumber, Quantity, QtyPerSet)
-    End Function
+    Private Shared Sub NewOrderLine(OrderID As Int64, ItemID As Int64, ItemNumber As Integer, Quantity As Double, Optional QtyPerSet As Double = 1)
+        Scalar("INSERT INTO OrdersItems (OrderID, ItemID, ItemNumber, Quantity, QtyPerSet, PriceEach, PriceExt) VALUES (@p0, @p1, @p2, @p3, @p4, 5, 10)", OrderID, ItemID, ItemNumber, Quantity, QtyPerSet)
+    End Sub
 
     <Fact>
     Public Sub CoilCushionsAddOrderTakesStockOffAndDeleteOrderPutsItBackOnce()
@@ -40,13 +40,13 @@ Public Class DBQueriesTests
     Public Sub SwapOrderRowExchangesTwoLinesOnly()
         UseNewDatabase()
         Dim OrderID As Int64 = Insert("INSERT INTO Orders (CustomerID, Status) VALUES (1, 'Open')")
-        Dim First As Int64 = NewOrderLine(OrderID, 1, 1, 1)
-        Dim Second As Int64 = NewOrderLine(OrderID, 2, 2, 1)
-        Dim Third As Int64 = NewOrderLine(OrderID, 3, 3, 1)
+        NewOrderLine(OrderID, 11, 1, 1)
+        NewOrderLine(OrderID, 12, 2, 1)
+        NewOrderLine(OrderID, 13, 3, 1)
         Global.EVRADEX.SwapOrderRow(2, 1, OrderID)
-        Assert.Equal(2, CInt(Scalar("SELECT ItemNumber FROM OrdersItems WHERE ID = @p0", First)))
-        Assert.Equal(1, CInt(Scalar("SELECT ItemNumber FROM OrdersItems WHERE ID = @p0", Second)))
-        Assert.Equal(3, CInt(Scalar("SELECT ItemNumber FROM OrdersItems WHERE ID = @p0", Third)))
+        Assert.Equal(2, CInt(Scalar("SELECT ItemNumber FROM OrdersItems WHERE ItemID = 11")))
+        Assert.Equal(1, CInt(Scalar("SELECT ItemNumber FROM OrdersItems WHERE ItemID = 12")))
+        Assert.Equal(3, CInt(Scalar("SELECT ItemNumber FROM OrdersItems WHERE ItemID = 13")))
     End Sub
 
     <Fact>

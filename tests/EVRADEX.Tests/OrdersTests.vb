@@ -1,16 +1,4 @@
 Public Class OrdersTests
-    Implements IDisposable
-
-    Private ReadOnly Culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
-
-    ''' <summary>The order screens read back the dollar amounts they format, as on a US-English system.</summary>
-    Public Sub New()
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Threading.Thread.CurrentThread.CurrentCulture = Culture
-    End Sub
 
     Private Shared ReadOnly Property Forms As Global.EVRADEX.My.MyProject.MyForms
         Get
