@@ -74,13 +74,16 @@ Public Class MDI
     End Function
 
     Private Function AskStyleID() As Int64
-        Dim StyleID As Int64 = FindID("Style", InputBox("Style name:", "Style"))
+        Dim StyleName As String = InputBox("Style name:", "Style")
+        If StyleName = "" Then Return 0
+        Dim StyleID As Int64 = FindID("Style", StyleName)
         If StyleID = 0 Then MessageBox.Show("No style has that name.", "Style", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Return StyleID
     End Function
 
     Private Function AskCustomerID(ByRef CustomerName As String) As Int64
         CustomerName = InputBox("Customer name:", "Customer")
+        If CustomerName = "" Then Return 0
         Dim CustomerID As Int64 = FindID("Customer", CustomerName)
         If CustomerID = 0 Then MessageBox.Show("No customer has that name.", "Customer", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Return CustomerID
@@ -122,7 +125,8 @@ Public Class MDI
     End Sub
 
     Private Sub ChangePartNumberPricesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ChangePartNumberPricesToolStripMenuItem.Click
-        ChangeStyleItemPrice(InputBox("Customer part number:", "Change Part Number Prices"), AskPercent())
+        Dim PartNumber As String = InputBox("Customer part number:", "Change Part Number Prices")
+        If PartNumber <> "" Then ChangeStyleItemPrice(PartNumber, AskPercent())
     End Sub
 
     Private Sub UpdateStyleCostsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UpdateStyleCostsToolStripMenuItem.Click
@@ -133,8 +137,12 @@ Public Class MDI
         Dim StyleID As Int64 = AskStyleID()
         If StyleID = 0 Then Exit Sub
         Dim NewName As String = InputBox("New style name:", "Copy Style")
+        If NewName = "" Then Exit Sub
         Dim Site As String = InputBox("Site (Sherman, Florida, North Carolina, Cleveland, AW):", "Copy Style", COPYDB)
-        If CheckStyleName(NewName, "", Site) Then
+        If Site = "" Then Exit Sub
+        If Not {"Sherman", "Florida", "North Carolina", "Cleveland", "AW"}.Contains(Site) Then
+            MessageBox.Show("The site must be one of Sherman, Florida, North Carolina, Cleveland, AW.", "Copy Style", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        ElseIf CheckStyleName(NewName, "", Site) Then
             MessageBox.Show("Style copied to " & Site & " with ID " & CopyAStyle(StyleID, NewName, Site) & ".", "Copy Style")
         Else
             MessageBox.Show("The style name " & NewName & " is already used at " & Site & ".", "Copy Style", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -241,7 +249,11 @@ Public Class MDI
             ProductionStyleDescriptionReportPrint()
         Else
             Dim CustomerID As Int64 = FindID("Customer", CustomerName)
-            If CustomerID <> 0 Then ProductionStyleDescriptionReportPrint(0, CustomerID, CustomerName)
+            If CustomerID <> 0 Then
+                ProductionStyleDescriptionReportPrint(0, CustomerID, CustomerName)
+            Else
+                MessageBox.Show("No customer has that name.", "Customer", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            End If
         End If
     End Sub
 

@@ -117,6 +117,24 @@ Public Class DBQueriesTests
     End Sub
 
     <Fact>
+    Public Sub StyleCommandsOfTheMainWindowDoNothingWhenAPromptIsCancelled()
+        UseNewDatabase()
+        ShowMainWindow()
+        Dim Nameless As Int64 = NewStyle("", 1)
+        NewStyle("Bench", 1)
+        Dim Florida As Object = Scalar("SELECT COUNT(*) FROM [AlnoMexFlorida].dbo.Style")
+
+        Assert.Empty(MessagesWhile(Sub() Main.DeleteStyleToolStripMenuItem.PerformClick(), DialogResult.None))
+        Assert.Empty(MessagesWhile(Sub() Main.CopyStyleToolStripMenuItem.PerformClick(), DialogResult.None, "Bench", Nothing))
+        Assert.Empty(MessagesWhile(Sub() Main.CopyStyleToolStripMenuItem.PerformClick(), DialogResult.None, "Bench", "Bench 2", Nothing))
+        Assert.Equal("The site must be one of Sherman, Florida, North Carolina, Cleveland, AW.",
+            MessagesWhile(Sub() Main.CopyStyleToolStripMenuItem.PerformClick(), DialogResult.None, "Bench", "Bench 2", "Texas").Single())
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM Style WHERE ID = @p0", Nameless)))
+        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM Style")))
+        Assert.Equal(Florida, Scalar("SELECT COUNT(*) FROM [AlnoMexFlorida].dbo.Style"))
+    End Sub
+
+    <Fact>
     Public Sub DeleteStyleIsRefusedWhileOrdersUseIt()
         UseNewDatabase()
         Dim Used As Int64 = NewStyle("Used", 1)

@@ -7,10 +7,11 @@ Public Module FormDriving
 
     ''' <summary>
     ''' Runs Action and answers every message box it shows with Answer (None: just closes it),
-    ''' returning their texts.
+    ''' returning their texts. Its InputBoxes get Typed in turn; Nothing, or no more Typed, cancels one.
     ''' </summary>
-    Public Function MessagesWhile(Action As Action, Answer As DialogResult) As List(Of String)
+    Public Function MessagesWhile(Action As Action, Answer As DialogResult, ParamArray Typed() As String) As List(Of String)
         Dim Seen As New List(Of String)
+        Dim ToType As New Queue(Of String)(Typed)
         Dim Closer As New Timer With {.Interval = 50}
         AddHandler Closer.Tick,
             Sub()
@@ -19,6 +20,11 @@ Public Module FormDriving
                         Seen.Add(CStr(Box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Box)))
                         If Answer <> DialogResult.None Then Box.DialogResult = Answer
                         Box.Close()
+                    ElseIf Box.GetType() Is GetType(Form) AndAlso Box.CancelButton IsNot Nothing Then
+                        ' Mono's InputBox is a plain form with a text box, OK and Cancel.
+                        Dim Text As String = If(ToType.Count > 0, ToType.Dequeue(), Nothing)
+                        Box.Controls.OfType(Of TextBox)().Single().Text = Text
+                        Box.DialogResult = If(Text Is Nothing, DialogResult.Cancel, DialogResult.OK)
                     End If
                 Next
             End Sub
