@@ -249,7 +249,8 @@ Partial Class FiberEntry
         '
         'PrintOnFiberOrderCheckBox
         '
-        Me.PrintOnFiberOrderCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.FiberBindingSource, "PrintOnFiberOrder", True))
+        ' Checked, not CheckState: Mono's Binding cannot convert the bit column to CheckState.
+        Me.PrintOnFiberOrderCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.FiberBindingSource, "PrintOnFiberOrder", True))
         Me.PrintOnFiberOrderCheckBox.Location = New System.Drawing.Point(118, 192)
         Me.PrintOnFiberOrderCheckBox.Name = "PrintOnFiberOrderCheckBox"
         Me.PrintOnFiberOrderCheckBox.Size = New System.Drawing.Size(214, 24)

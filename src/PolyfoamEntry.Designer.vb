@@ -248,7 +248,8 @@
         '
         'PrintOnFoamOrderCheckBox
         '
-        Me.PrintOnFoamOrderCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.PolyfoamBindingSource, "PrintOnFoamOrder", True))
+        ' Checked, not CheckState: Mono's Binding cannot convert the bit column to CheckState.
+        Me.PrintOnFoamOrderCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PolyfoamBindingSource, "PrintOnFoamOrder", True))
         Me.PrintOnFoamOrderCheckBox.Location = New System.Drawing.Point(123, 198)
         Me.PrintOnFoamOrderCheckBox.Name = "PrintOnFoamOrderCheckBox"
         Me.PrintOnFoamOrderCheckBox.Size = New System.Drawing.Size(214, 24)

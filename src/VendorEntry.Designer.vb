@@ -504,7 +504,8 @@ Partial Class VendorEntry
         '
         'InActiveCheckBox
         '
-        Me.InActiveCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.VendorsBindingSource, "InActive", True))
+        ' Checked, not CheckState: Mono's Binding cannot convert the bit column to CheckState.
+        Me.InActiveCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.VendorsBindingSource, "InActive", True))
         Me.InActiveCheckBox.Location = New System.Drawing.Point(105, 322)
         Me.InActiveCheckBox.Name = "InActiveCheckBox"
         Me.InActiveCheckBox.Size = New System.Drawing.Size(104, 24)
