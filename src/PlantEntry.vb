@@ -13,6 +13,7 @@ Public Class PlantEntry
             ' Pushes the pending edit into the table so Update sends it.
             PlantBindingSource.EndEdit()
             Me.PlantTableAdapter.Update(Me.PlantDataSet.Plant)
+            PlantBindingSource.ResetBindings(False) ' Mono's bound boxes miss the ID the insert reads back
         Else
             MessageBox.Show("You must enter a Plant Name before saving.", "Invalid Entry", MessageBoxButtons.OK, MessageBoxIcon.Error)
             NameTextBox.Focus()   'first field we need filled in

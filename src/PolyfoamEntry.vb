@@ -17,6 +17,7 @@ Public Class PolyfoamEntry
             Me.Validate()
             Me.PolyfoamBindingSource.EndEdit()
             Me.PolyfoamTableAdapter.Update(Me.BunDataSet.Polyfoam)
+            Me.PolyfoamBindingSource.ResetBindings(False) ' Mono's bound boxes miss the ID the insert reads back
         Else
             MessageBox.Show("You must enter a Polyfoam Name before saving.", "Invalid Entry", MessageBoxButtons.OK, MessageBoxIcon.Error)
             NameTextBox.Focus()

@@ -12,6 +12,7 @@ Public Class VendorEntry
             ' Commits pending edits to the row so Update writes them.
             Me.VendorsBindingSource.EndEdit()
             Me.VendorsTableAdapter.Update(Me.VendorDataSet.Vendors)
+            Me.VendorsBindingSource.ResetBindings(False) ' Mono's bound boxes miss the ID the insert reads back
         Else
             MessageBox.Show("You must enter a Vendor Name before saving.", "Invalid Entry", MessageBoxButtons.OK, MessageBoxIcon.Error)
             NameTextBox.Focus()
