@@ -95,8 +95,9 @@ Public Class CoilInventoryAdjust
     Private Sub DataGridView1_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellEndEdit
         Dim RowNum As Long
         RowNum = e.RowIndex
-        ' A blank or non-numeric adjustment is reset to 0.
-        If DataGridView1.Rows(RowNum).Cells(2).Value <> "" Then
+        ' A blank or non-numeric adjustment is reset to 0. The value may be a number (it starts as
+        ' 0, and Mono keeps a typed entry as a number), so it is compared as text.
+        If Convert.ToString(DataGridView1.Rows(RowNum).Cells(2).Value) <> "" Then
             If IsNumeric(DataGridView1.Rows(RowNum).Cells(2).Value) Then
                 ' New quantity is on hand plus adjustment, e.g. 12 + (-5) = 7.
                 DataGridView1.Rows(RowNum).Cells(3).Value = CDbl(DataGridView1.Rows(RowNum).Cells(1).Value) + CDbl(DataGridView1.Rows(RowNum).Cells(2).Value)
