@@ -34,7 +34,13 @@ Public Module FormDriving
 
     ''' <summary>Puts Value in the box and commits its bindings, as leaving the box does.</summary>
     Public Sub Enter(Box As Control, Value As Object)
-        If TypeOf Box Is ComboBox Then CType(Box, ComboBox).SelectedValue = Value Else Box.Text = CStr(Value)
+        If TypeOf Box Is ComboBox Then
+            CType(Box, ComboBox).SelectedValue = Value
+        ElseIf TypeOf Box Is CheckBox Then
+            CType(Box, CheckBox).Checked = CBool(Value)
+        Else
+            Box.Text = CStr(Value)
+        End If
         For Each Bound As Binding In Box.DataBindings
             Bound.WriteValue()
         Next

@@ -5,85 +5,139 @@ Public Class SetupScreensTests
         End Get
     End Property
 
+    ''' <summary>
+    ''' Opens Screen, picks the row named Existing in its Select box and runs Shows on the bound boxes, then
+    ''' adds a row with New (or Add), Fill and Save, as a user does. Checks that the rows already there are
+    ''' unchanged and returns the new row as stored.
+    ''' </summary>
+    Private Shared Function PickThenAdd(Screen As Form, TableName As String, Existing As String, Shows As Action, Fill As Action) As DataRow
+        ' A row deleted earlier leaves the next ID above those the screen numbers new rows with, so an
+        ' ID label that shows the new ID shows the one the insert read back.
+        Scalar("INSERT INTO " & TableName & " (Name) VALUES ('Gone'); DELETE FROM " & TableName & " WHERE Name = 'Gone'")
+        Dim Before As DataTable = Table("SELECT * FROM " & TableName & " ORDER BY ID")
+        Screen.Show()
+        Dim Pick As ComboBox = CType(Screen.Controls("ComboBox1"), ComboBox)
+        Pick.SelectedIndex = Pick.FindStringExact(Existing)
+        Shows()
+        CType(If(Screen.Controls("btnNew"), Screen.Controls("btnAdd")), Button).PerformClick()
+        Fill()
+        CType(Screen.Controls("btnSave"), Button).PerformClick()
+        Dim After As DataTable = Table("SELECT * FROM " & TableName & " ORDER BY ID")
+        Assert.Equal(Before.Rows.Count + 1, After.Rows.Count)
+        For i As Integer = 0 To Before.Rows.Count - 1
+            Assert.Equal(Before.Rows(i).ItemArray, After.Rows(i).ItemArray)
+        Next
+        Return After.Rows(Before.Rows.Count)
+    End Function
+
     <Fact>
-    Public Sub FiberEntryAddsAndSavesAFiber()
+    Public Sub FiberEntryShowsAFiberAndAddsOne()
         UseNewDatabase()
         Dim Vendor As Int64 = Insert("INSERT INTO Vendors (Name, InActive) VALUES ('Fiber Mill', 0)")
+        Insert("INSERT INTO Fiber (Name, Width, VendorID, PrintOnFiberOrder, CostPerBF) VALUES ('Poly 4oz', 48, @p0, 0, 0.2)", Vendor)
+        Insert("INSERT INTO Fiber (Name, Width, Grade, VendorID, PrintOnFiberOrder, CostPerBF, EnteredBy) VALUES ('Poly 5oz', 60, 'B', @p0, 1, 0.3, 'ann')", Vendor)
         Using Screen As New Global.EVRADEX.FiberEntry
-            Screen.Show()
-            Screen.btnNew.PerformClick()
-            Enter(Screen.NameTextBox, "Poly 6oz")
-            Enter(Screen.WidthTextBox, "54")
-            Enter(Screen.GradeTextBox, "A")
-            Enter(Screen.VendorIDComboBox, Vendor)
-            Enter(Screen.CostPerBFTextBox, "0.25")
-            Screen.btnSave.PerformClick()
+            Dim Saved As DataRow = PickThenAdd(Screen, "Fiber", "Poly 5oz",
+                Sub()
+                    Assert.Equal({"Poly 5oz", "60", "B", "ann", True}, {Screen.NameTextBox.Text, Screen.WidthTextBox.Text, Screen.GradeTextBox.Text, Screen.EnteredByLabel1.Text, Screen.PrintOnFiberOrderCheckBox.Checked})
+                    Assert.Equal(0.3, CDbl(Screen.CostPerBFTextBox.Text))
+                    Assert.Equal(Vendor, CLng(Screen.VendorIDComboBox.SelectedValue))
+                End Sub,
+                Sub()
+                    Enter(Screen.NameTextBox, "Poly 6oz")
+                    Enter(Screen.WidthTextBox, "54")
+                    Enter(Screen.VendorIDComboBox, Vendor)
+                    Enter(Screen.PrintOnFiberOrderCheckBox, True)
+                    Enter(Screen.CostPerBFTextBox, "0.25")
+                End Sub)
+            Assert.Equal({"Poly 6oz", 54.0, Vendor, True, 0.25, "admin"}, {Saved("Name"), Saved("Width"), Saved("VendorID"), Saved("PrintOnFiberOrder"), Saved("CostPerBF"), Saved("EnteredBy")})
         End Using
-        Dim Saved As DataRow = Table("SELECT * FROM Fiber").Rows.Cast(Of DataRow)().Single()
-        Assert.Equal("Poly 6oz", Saved("Name"))
-        Assert.Equal(54.0, CDbl(Saved("Width")))
-        Assert.Equal(Vendor, CLng(Saved("VendorID")))
-        Assert.Equal(0.25, CDbl(Saved("CostPerBF")))
-        Assert.Equal("admin", Saved("EnteredBy"))
     End Sub
 
     <Fact>
-    Public Sub PolyfoamEntryListsTheVendorsAndSavesAPolyfoam()
+    Public Sub PolyfoamEntryShowsAPolyfoamAndAddsOne()
         UseNewDatabase()
         Insert("INSERT INTO Vendors (Name, InActive) VALUES ('Foam Works', 0)")
         Dim Vendor As Int64 = Insert("INSERT INTO Vendors (Name, InActive) VALUES ('Bun Supply', 0)")
+        Insert("INSERT INTO Polyfoam (Name, Length, PrintOnFoamOrder, CostPerBF) VALUES ('1.2 LD', 72, 0, 1)")
+        Insert("INSERT INTO Polyfoam (Name, Length, VendorID, PrintOnFoamOrder, CostPerBF) VALUES ('1.5 MD', 76, @p0, 1, 1.25)", Vendor)
         Using Screen As New Global.EVRADEX.PolyfoamEntry
-            Screen.Show()
-            Assert.Equal(2, Screen.VendorIDComboBox.Items.Count)
-            Screen.btnNew.PerformClick()
-            Enter(Screen.NameTextBox, "1.8 HD")
-            Enter(Screen.LengthTextBox, "80")
-            Enter(Screen.VendorIDComboBox, Vendor)
-            Enter(Screen.CostPerBFTextBox, "1.5")
-            Screen.btnSave.PerformClick()
+            Dim Saved As DataRow = PickThenAdd(Screen, "Polyfoam", "1.5 MD",
+                Sub()
+                    Assert.Equal({"1.5 MD", "76", "Bun Supply"}, {Screen.NameTextBox.Text, Screen.LengthTextBox.Text, Screen.VendorIDComboBox.Text})
+                    Assert.Equal(1.25, CDbl(Screen.CostPerBFTextBox.Text))
+                    Assert.True(Screen.PrintOnFoamOrderCheckBox.Checked)
+                End Sub,
+                Sub()
+                    Enter(Screen.NameTextBox, "1.8 HD")
+                    Enter(Screen.LengthTextBox, "80")
+                    Enter(Screen.VendorIDComboBox, Vendor)
+                    Enter(Screen.CostPerBFTextBox, "1.5")
+                End Sub)
+            Assert.Equal(CStr(Saved("ID")), Screen.IDLabel1.Text)
+            Assert.Equal({"1.8 HD", 80.0, Vendor, 1.5, "admin"}, {Saved("Name"), Saved("Length"), Saved("VendorID"), Saved("CostPerBF"), Saved("EnteredBy")})
         End Using
-        Dim Saved As DataRow = Table("SELECT * FROM Polyfoam").Rows.Cast(Of DataRow)().Single()
-        Assert.Equal("1.8 HD", Saved("Name"))
-        Assert.Equal(80.0, CDbl(Saved("Length")))
-        Assert.Equal(Vendor, CLng(Saved("VendorID")))
-        Assert.Equal(1.5, CDbl(Saved("CostPerBF")))
-        Assert.Equal("admin", Saved("EnteredBy"))
     End Sub
 
     <Fact>
-    Public Sub VendorEntryAddsAndSavesAVendor()
+    Public Sub VendorEntryShowsAVendorAndAddsOne()
         UseNewDatabase()
+        Insert("INSERT INTO Vendors (Name, City, InActive) VALUES ('Foam Works', 'Tupelo', 0)")
+        Insert("INSERT INTO Vendors (Name, City, Contact, InActive) VALUES ('Old Mill', 'Dalton', 'Bob', 1)")
         Using Screen As New Global.EVRADEX.VendorEntry
-            Screen.Show()
-            Screen.btnAdd.PerformClick()
-            Enter(Screen.NameTextBox, "Fiber Mill")
-            Enter(Screen.CityTextBox, "Dalton")
-            Enter(Screen.ContactTextBox, "Ann")
-            Screen.btnSave.PerformClick()
+            Dim Saved As DataRow = PickThenAdd(Screen, "Vendors", "Old Mill",
+                Sub()
+                    Assert.Equal({"Old Mill", "Dalton", "Bob"}, {Screen.NameTextBox.Text, Screen.CityTextBox.Text, Screen.ContactTextBox.Text})
+                    Assert.True(Screen.InActiveCheckBox.Checked)
+                End Sub,
+                Sub()
+                    Enter(Screen.NameTextBox, "Fiber Mill")
+                    Enter(Screen.CityTextBox, "Dalton")
+                    Enter(Screen.ContactTextBox, "Ann")
+                End Sub)
+            Assert.Equal(CStr(Saved("ID")), Screen.IDLabel1.Text)
+            Assert.Equal({"Fiber Mill", "Dalton", "Ann", False, "admin"}, {Saved("Name"), Saved("City"), Saved("Contact"), Saved("InActive"), Saved("EnteredBy")})
         End Using
-        Dim Saved As DataRow = Table("SELECT * FROM Vendors").Rows.Cast(Of DataRow)().Single()
-        Assert.Equal("Fiber Mill", Saved("Name"))
-        Assert.Equal("Dalton", Saved("City"))
-        Assert.Equal("Ann", Saved("Contact"))
-        Assert.False(CBool(Saved("InActive")))
-        Assert.Equal("admin", Saved("EnteredBy"))
     End Sub
 
     <Fact>
-    Public Sub PlantEntryRefusesABlankNameAndSavesANamedPlant()
+    Public Sub PlantEntryShowsAPlantRefusesABlankNameAndAddsOne()
         UseNewDatabase()
+        Insert("INSERT INTO Plants (Name, EnteredBy) VALUES ('Sherman', 'ann')")
+        Insert("INSERT INTO Plants (Name, EnteredBy) VALUES ('Florida', 'bob')")
         Using Screen As New Global.EVRADEX.PlantEntry
-            Screen.Show()
-            Screen.btnAdd.PerformClick()
-            Dim Shown As List(Of String) = MessagesWhile(Sub() Screen.btnSave.PerformClick())
-            Assert.Equal("You must enter a Plant Name before saving.", Shown.Single())
-            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM Plants")))
-
-            Enter(Screen.NameTextBox, "Sherman")
-            Screen.btnSave.PerformClick()
+            Dim Saved As DataRow = PickThenAdd(Screen, "Plants", "Florida",
+                Sub() Assert.Equal({"Florida", "bob"}, {Screen.NameTextBox.Text, Screen.EnteredByLabel1.Text}),
+                Sub()
+                    Dim Shown As List(Of String) = MessagesWhile(Sub() Screen.btnSave.PerformClick())
+                    Assert.Equal("You must enter a Plant Name before saving.", Shown.Single())
+                    Enter(Screen.NameTextBox, "Cleveland")
+                End Sub)
+            Assert.Equal(CStr(Saved("ID")), Screen.IDLabel1.Text)
+            Assert.Equal({"Cleveland", "admin"}, {Saved("Name"), Saved("EnteredBy")})
         End Using
-        Assert.Equal("Sherman", Scalar("SELECT Name FROM Plants"))
-        Assert.Equal("admin", Scalar("SELECT EnteredBy FROM Plants"))
+    End Sub
+
+    <Fact>
+    Public Sub CoilInventoryAdjustSavesTheAdjustmentsEnteredInTheGrid()
+        UseNewDatabase()
+        For Each Coil As String In {"Coil A", "Coil B", "Coil C"}
+            Insert("INSERT INTO StyleItems (StyleID, StyleItem, Name, CoilCushion) VALUES (1, 1, @p0, 1)", Coil)
+        Next
+        Insert("INSERT INTO CoilInventory (Name, Qty) VALUES ('Coil A', 12)")
+        Insert("INSERT INTO CoilInventory (Name, Qty) VALUES ('Coil C', 7)")
+        Using Screen As New Global.EVRADEX.CoilInventoryAdjust
+            Screen.Show()
+            Dim Grid As DataGridView = Screen.DataGridView1
+            For Each Adjustment As Integer() In {({0, -5}), ({1, 24})}
+                Grid.Rows(Adjustment(0)).Cells(2).Value = Adjustment(1)
+                GetType(DataGridView).GetMethod("OnCellEndEdit", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Grid, {New DataGridViewCellEventArgs(2, Adjustment(0))})
+            Next
+            Assert.Equal({7.0, 24.0, 0.0}, Grid.Rows.Cast(Of DataGridViewRow)().Select(Function(Row) CDbl(Row.Cells(3).Value)))
+            Assert.Empty(MessagesWhile(Sub() Screen.btnSave.PerformClick()))
+        End Using
+        Dim Stock As DataTable = Table("SELECT Name, Qty FROM CoilInventory ORDER BY Name")
+        Assert.Equal({"Coil A 7", "Coil B 24", "Coil C 7"}, Stock.Rows.Cast(Of DataRow)().Select(Function(Row) Row("Name") & " " & CDbl(Row("Qty"))))
     End Sub
 
     <Fact>
