@@ -13,6 +13,7 @@ Public Class PlantEntry
             ' Pushes the pending edit into the table so Update sends it.
             PlantBindingSource.EndEdit()
             Me.PlantTableAdapter.Update(Me.PlantDataSet.Plant)
+            PlantBindingSource.ResetBindings(False) ' Mono's bound boxes miss the ID the insert reads back
         Else
             MessageBox.Show("You must enter a Plant Name before saving.", "Invalid Entry", MessageBoxButtons.OK, MessageBoxIcon.Error)
             NameTextBox.Focus()   'first field we need filled in
@@ -30,6 +31,7 @@ Public Class PlantEntry
             ' click time, not save time.
             Me.PlantDataSet.Plant.EnteredDateColumn.DefaultValue = Now() 'When adding new record, set EnteredDate to Current Date/Time
             PlantBindingSource.AddNew() 'Set up for add of new Plant
+            PlantBindingSource.Position = PlantBindingSource.Count - 1 ' Mono's AddNew leaves Position on the row shown
             NameTextBox.Focus() 'This is the first field the user needs to fill in
         Else
             NameTextBox.Focus()

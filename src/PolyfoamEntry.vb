@@ -17,6 +17,7 @@ Public Class PolyfoamEntry
             Me.Validate()
             Me.PolyfoamBindingSource.EndEdit()
             Me.PolyfoamTableAdapter.Update(Me.BunDataSet.Polyfoam)
+            Me.PolyfoamBindingSource.ResetBindings(False) ' Mono's bound boxes miss the ID the insert reads back
         Else
             MessageBox.Show("You must enter a Polyfoam Name before saving.", "Invalid Entry", MessageBoxButtons.OK, MessageBoxIcon.Error)
             NameTextBox.Focus()
@@ -32,6 +33,7 @@ Public Class PolyfoamEntry
             Me.BunDataSet.Polyfoam.EnteredByColumn.DefaultValue = MDI.CURRENTUSER
             Me.BunDataSet.Polyfoam.EnteredDateColumn.DefaultValue = Now
             Me.PolyfoamBindingSource.AddNew()
+            Me.PolyfoamBindingSource.Position = Me.PolyfoamBindingSource.Count - 1 ' Mono's AddNew leaves Position on the row shown
             NameTextBox.Focus()
         Else
             NameTextBox.Focus()
