@@ -40,6 +40,8 @@ Partial Public Class OrderEntry
 
         'Add a new order to the Binding Source
         OrdersBindingSource.AddNew()
+        ' Mono's AddNew stays on the order shown; .NET moves to the new row.
+        OrdersBindingSource.MoveLast()
         BindItemsGrid()
 
         'Clear the selection
@@ -54,6 +56,8 @@ Partial Public Class OrderEntry
     ''' </summary>
     Private Sub BindItemsGrid()
         OrdersItemsDataGridView.DataSource = Nothing
+        ' Mono's BindingSource keeps its old list when the same DataMember is set again.
+        OrdersItemsBindingSource.DataMember = ""
         OrdersItemsBindingSource.DataMember = "FK_Orders_OrdersItems"
         OrdersItemsDataGridView.DataSource = OrdersItemsBindingSource
     End Sub
@@ -85,6 +89,8 @@ Partial Public Class OrderEntry
             OrdersItemsTableAdapter.Update(OrdersDataSet.OrdersItems)
             ' Mono's bindings miss the new order ID the insert brought back; this shows it.
             IDTextBox.DataBindings("Text").ReadValue()
+            ' Mono's items grid keeps following the order's old (-1) key.
+            BindItemsGrid()
 
             ' Re-enabled only after a successful save, undoing the disable in NewOrder.
             btnNew.Enabled = True

@@ -57,41 +57,50 @@ Public Class OrdersTests
     End Function
 
     <Fact>
-    Public Sub NewOrderFromTheMenuSavesItsPricedItemsAndTakesTheCoilsOffInventory()
+    Public Sub TwoNewOrdersSavedTwiceInOneWindowKeepTheirPricedItemsAndTakeTheCoilsOffInventory()
         UseNewDatabase()
         Dim ShipTo As Int64
         Dim Customer As Int64 = NewCustomer(ShipTo)
         NewStyle(Customer, "Sofa 100", "Coil Seat", 12.5, 2, True)
         NewStyle(Customer, "Chair 200", "Back Pillow", 8, 1, False)
+        Dim Harbor As Int64 = Insert("INSERT INTO Customer (Name, TermsID, Upcharge, InActive) SELECT 'Harbor Seating', TermsID, 0, 0 FROM Customer WHERE ID = @p0", Customer)
+        Dim HarborDock As Int64 = Insert("INSERT INTO CustomerShipTo (CustomerID, ShipTo) VALUES (@p0, 'Harbor Yard')", Harbor)
+        NewStyle(Harbor, "Bench 300", "Bench Seat", 20, 1, False)
         Insert("INSERT INTO CoilInventory (Name, Qty) VALUES ('Coil Seat', 100)")
         ShowMainWindow()
         Dim Shown As List(Of String) = MessagesWhile(
             Sub()
                 Main.NewOrderToolStripMenuItem.PerformClick()
                 Using Screen As Global.EVRADEX.OrderEntry = Forms.OrderEntry
-                    Screen.CustomerIDComboBox.SelectedValue = Customer
-                    Screen.TabControl1.SelectedTab = Screen.TabPage3
-                    Screen.cmbShipTo.SelectedValue = ShipTo
-                    For Each Line In {("Sofa 100", "3"), ("Chair 200", "4")}
-                        Screen.cmbStyle.Text = Line.Item1
-                        Screen.txtQty.Text = Line.Item2
-                        Screen.btnInsert.PerformClick()
+                    For Each Order In {(Customer, ShipTo, {("Sofa 100", "3"), ("Chair 200", "4")}), (Harbor, HarborDock, {("Bench 300", "2")})}
+                        If Order.Item1 = Harbor Then Screen.btnNew.PerformClick()
+                        Screen.CustomerIDComboBox.SelectedValue = Order.Item1
+                        Screen.TabControl1.SelectedTab = Screen.TabPage3
+                        Screen.cmbShipTo.SelectedValue = Order.Item2
+                        For Each Line In Order.Item3
+                            Screen.cmbStyle.Text = Line.Item1
+                            Screen.txtQty.Text = Line.Item2
+                            Screen.btnInsert.PerformClick()
+                        Next
+                        Screen.btnSave.PerformClick()
+                        Screen.btnSave.PerformClick()
                     Next
-                    Screen.btnSave.PerformClick()
                 End Using
             End Sub)
         Assert.Empty(Shown)
-        Dim Order As DataRow = Table("SELECT * FROM Orders").Rows.Cast(Of DataRow)().Single()
-        Assert.Equal(Customer, CLng(Order("CustomerID")))
-        Assert.Equal("Acme Furniture", Order("BillTo"))
-        Assert.Equal("Acme Dock 2", Order("ShipTo"))
-        Assert.Equal("Rome", Order("ShipToCity"))
-        Assert.Equal(107.0, CDbl(Order("Total")))
-        Dim Items As DataTable = Table("SELECT * FROM OrdersItems WHERE OrderID = @p0 ORDER BY ItemNumber", Order("ID"))
-        Assert.Equal({"Sofa 100", "Chair 200"}, Items.Rows.Cast(Of DataRow)().Select(Function(Row) CStr(Row("StyleName"))))
-        Assert.Equal({75.0, 32.0}, Items.Rows.Cast(Of DataRow)().Select(Function(Row) CDbl(Row("PriceExt"))))
+        Dim Orders As DataRow() = Table("SELECT * FROM Orders ORDER BY ID").Rows.Cast(Of DataRow)().ToArray()
+        Assert.Equal({Customer, Harbor}, Orders.Select(Function(Order) CLng(Order("CustomerID"))))
+        Assert.Equal({"Acme Furniture", "Harbor Seating"}, Orders.Select(Function(Order) CStr(Order("BillTo"))))
+        Assert.Equal({"Acme Dock 2", "Harbor Yard"}, Orders.Select(Function(Order) CStr(Order("ShipTo"))))
+        Assert.Equal("Rome", Orders(0)("ShipToCity"))
+        Assert.Equal({107.0, 40.0}, Orders.Select(Function(Order) CDbl(Order("Total"))))
+        Assert.Equal({10.0, 2.0}, Orders.Select(Function(Order) CDbl(Order("TotalCost"))))
+        Dim Items As DataTable = Table("SELECT * FROM OrdersItems ORDER BY OrderID, ItemNumber")
+        Assert.Equal({Orders(0)("ID"), Orders(0)("ID"), Orders(1)("ID")}, Items.Rows.Cast(Of DataRow)().Select(Function(Row) Row("OrderID")))
+        Assert.Equal({"Sofa 100", "Chair 200", "Bench 300"}, Items.Rows.Cast(Of DataRow)().Select(Function(Row) CStr(Row("StyleName"))))
+        Assert.Equal({75.0, 32.0, 40.0}, Items.Rows.Cast(Of DataRow)().Select(Function(Row) CDbl(Row("PriceExt"))))
         Assert.Equal(94.0, CDbl(Scalar("SELECT Qty FROM CoilInventory WHERE Name = 'Coil Seat'")))
-        Assert.Equal(6.0, CDbl(Scalar("SELECT Qty FROM CoilInventoryOrderLog WHERE OrderID = @p0", Order("ID"))))
+        Assert.Equal(6.0, CDbl(Scalar("SELECT Qty FROM CoilInventoryOrderLog WHERE OrderID = @p0", Orders(0)("ID"))))
     End Sub
 
     <Fact>
