@@ -13,6 +13,8 @@ Public Class ReceivePaymentEntry
 
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
 
+        ' Mono lets the focus leave a refused payment; its edit must end before the rows go.
+        InvoicePaymentsDataGridView.CancelEdit()
         InvoicePaymentsDataSet.InvoicePayments.Clear()
         InvoicePaymentsTableAdapter.FillByCustomerAndOpen(InvoicePaymentsDataSet.InvoicePayments, CLng(ComboBox1.SelectedValue))
     End Sub
@@ -66,14 +68,16 @@ Public Class ReceivePaymentEntry
         End If
     End Sub
 
-    Private Sub ValidateRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles InvoicePaymentsDataGridView.RowValidating
+    ' Mono's grid raises no RowValidating and never marks a row dirty; it raises CellValidating with the
+    ' edited payment (not yet in the cell) when the user leaves the row or presses Save.
+    Private Sub ValidateRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles InvoicePaymentsDataGridView.CellValidating
         'displays error message in the error column  and stops from exiting the field.
         Dim errorMessage As String = "Invalid Input:"
-        If Me.InvoicePaymentsDataGridView.IsCurrentRowDirty And Me.InvoicePaymentsDataGridView.CurrentRow IsNot Nothing Then
+        If Me.InvoicePaymentsDataGridView.IsCurrentCellInEditMode And Me.InvoicePaymentsDataGridView.CurrentRow IsNot Nothing Then
             If (CDbl(Me.InvoicePaymentsDataGridView.CurrentRow.Cells(6).Value) > 0) Then
                 ' Column 6 is InvoiceBalance and column 7 is Payment. On a positive balance, the
                 ' payment may not exceed it.
-                If (CDbl(Me.InvoicePaymentsDataGridView.CurrentRow.Cells(7).Value) > CDbl(Me.InvoicePaymentsDataGridView.CurrentRow.Cells(6).Value)) Then
+                If (CDbl(e.FormattedValue) > CDbl(Me.InvoicePaymentsDataGridView.CurrentRow.Cells(6).Value)) Then
                     errorMessage = errorMessage + vbCrLf + "Payment Amount cannot be greater than the Invoice Balance."
 
                 End If
@@ -81,7 +85,7 @@ Public Class ReceivePaymentEntry
                 ' On a zero or negative balance, the payment may not be more negative than the
                 ' balance. For example, with a balance of -50, a payment of -60 is rejected and
                 ' -30 passes.
-                If (CDbl(Me.InvoicePaymentsDataGridView.CurrentRow.Cells(6).Value) > CDbl(Me.InvoicePaymentsDataGridView.CurrentRow.Cells(7).Value)) Then
+                If (CDbl(Me.InvoicePaymentsDataGridView.CurrentRow.Cells(6).Value) > CDbl(e.FormattedValue)) Then
                     errorMessage = errorMessage + vbCrLf + "Payment Amount cannot be greater than the Invoice Balance."
 
                 End If
@@ -98,6 +102,8 @@ Public Class ReceivePaymentEntry
     End Sub
 
     Private Sub btnSaveNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveNew.Click
+        ' Mono clicks Save although the grid refused the payment being edited; .NET keeps the focus there.
+        If Not InvoicePaymentsDataGridView.EndEdit() Then Return
 
         If ComboBox1.Text <> "" Then
             ' Every loaded row is visited, but zero payments are skipped. All saved rows share one

@@ -148,32 +148,33 @@ Public Class SetupScreensTests
     End Sub
 
     <Fact>
-    Public Sub ReceivePaymentRowValidatingRefusesAPaymentAboveTheBalance()
+    Public Sub ReceivePaymentRefusesAPaymentAboveTheBalanceAsItIsEntered()
         UseNewDatabase()
         Dim Customer As Int64 = NewCustomer("Acme Furniture")
-        NewOrder(Customer, 100, 40)
+        Dim Order As Int64 = NewOrder(Customer, 100, 40)
         NewOrder(Customer, 50, 0)
         Using Screen As New Global.EVRADEX.ReceivePaymentEntry
             Screen.Show()
             Screen.ComboBox1.SelectedValue = Customer
             Dim Grid As DataGridView = Screen.InvoicePaymentsDataGridView
-            ' Mono's grid never raises RowValidating and never marks an edited cell dirty: the test
-            ' sets the edited state and raises the event, as leaving an edited row does on .NET.
-            Dim Flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
-            Dim Leaves = Function(Payment As Double) As Boolean
-                             Grid.CurrentCell = Grid.Rows(0).Cells(7)
-                             Grid.CurrentCell.Value = Payment
-                             GetType(DataGridView).GetField("isCurrentCellDirty", Flags).SetValue(Grid, True)
-                             Dim Args As New DataGridViewCellCancelEventArgs(7, 0)
-                             GetType(DataGridView).GetMethod("OnRowValidating", Flags).Invoke(Grid, {Args})
-                             GetType(DataGridView).GetField("isCurrentCellDirty", Flags).SetValue(Grid, False)
-                             Return Not Args.Cancel
-                         End Function
-            Assert.False(Leaves(61))
+            ' Types the payment into the first row's cell and moves on to the second row.
+            Dim Pays = Function(Payment As String) As Boolean
+                           Grid.CurrentCell = Grid.Rows(0).Cells(7)
+                           Grid.BeginEdit(True)
+                           Grid.EditingControl.Text = Payment
+                           Grid.CurrentCell = Grid.Rows(1).Cells(7)
+                           Return Grid.CurrentCell.RowIndex = 1
+                       End Function
+            Assert.False(Pays("61"))
             Assert.Contains("Payment Amount cannot be greater than the Invoice Balance.", Grid.Rows(0).ErrorText)
-            Assert.True(Leaves(60))
+            Screen.btnSaveNew.PerformClick()
+            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM InvoicePayments")))
+            Assert.True(Pays("60"))
             Assert.Equal("", Grid.Rows(0).ErrorText)
+            Screen.btnSaveNew.PerformClick()
         End Using
+        Assert.Equal(60.0, CDbl(Scalar("SELECT PaymentAmount FROM InvoicePayments")))
+        Assert.Equal(100.0, CDbl(Scalar("SELECT AmountPaid FROM Orders WHERE ID = @p0", Order)))
     End Sub
 
     Private Shared Function NewQuotedStyle(CustomerID As Int64, Name As String, Price As Double, ItemPrice As Double) As Int64
