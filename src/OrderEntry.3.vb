@@ -249,6 +249,12 @@ Partial Public Class OrderEntry
         OrdersBindingSource.Current("BillToFax") = ""
       End If
       OrdersBindingSource.Current("TermsID") = CustomerInfo.TermsID
+      ' Mono's boxes on a tab already shown keep their old text, which Save writes back.
+      For Each Box As Control In TabPage2.Controls
+        For Each Bound As Binding In Box.DataBindings
+          Bound.ReadValue()
+        Next
+      Next
       ' Only this customer's styles are loaded into the style list.
       StyleTableAdapter.FillByCustomerID(StyleEntryDataSet.Style, CLng(CustomerIDComboBox.SelectedValue))
       ' This clears the ship-to choice for the new customer. LoadShipToInfo does nothing while the

@@ -69,7 +69,8 @@ Public Class ReceivePaymentEntry
     End Sub
 
     ' Mono's grid raises no RowValidating and never marks a row dirty; it raises CellValidating with the
-    ' edited payment (not yet in the cell) when the user leaves the row or presses Save.
+    ' edited payment (not yet in the cell) when the user leaves the row or presses Save. .NET gives the
+    ' typed text there, so text that is no number counts as 0 here and is left to DataError.
     Private Sub ValidateRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles InvoicePaymentsDataGridView.CellValidating
         'displays error message in the error column  and stops from exiting the field.
         Dim errorMessage As String = "Invalid Input:"
@@ -77,7 +78,7 @@ Public Class ReceivePaymentEntry
             If (CDbl(Me.InvoicePaymentsDataGridView.CurrentRow.Cells(6).Value) > 0) Then
                 ' Column 6 is InvoiceBalance and column 7 is Payment. On a positive balance, the
                 ' payment may not exceed it.
-                If (CDbl(e.FormattedValue) > CDbl(Me.InvoicePaymentsDataGridView.CurrentRow.Cells(6).Value)) Then
+                If (GetValue(Convert.ToString(e.FormattedValue)) > CDbl(Me.InvoicePaymentsDataGridView.CurrentRow.Cells(6).Value)) Then
                     errorMessage = errorMessage + vbCrLf + "Payment Amount cannot be greater than the Invoice Balance."
 
                 End If
@@ -85,7 +86,7 @@ Public Class ReceivePaymentEntry
                 ' On a zero or negative balance, the payment may not be more negative than the
                 ' balance. For example, with a balance of -50, a payment of -60 is rejected and
                 ' -30 passes.
-                If (CDbl(Me.InvoicePaymentsDataGridView.CurrentRow.Cells(6).Value) > CDbl(e.FormattedValue)) Then
+                If (CDbl(Me.InvoicePaymentsDataGridView.CurrentRow.Cells(6).Value) > GetValue(Convert.ToString(e.FormattedValue))) Then
                     errorMessage = errorMessage + vbCrLf + "Payment Amount cannot be greater than the Invoice Balance."
 
                 End If

@@ -74,6 +74,7 @@ Public Class OrdersTests
                 Using Screen As Global.EVRADEX.OrderEntry = Forms.OrderEntry
                     For Each Order In {(Customer, ShipTo, {("Sofa 100", "3"), ("Chair 200", "4")}), (Harbor, HarborDock, {("Bench 300", "2")})}
                         If Order.Item1 = Harbor Then Screen.btnNew.PerformClick()
+                        Screen.TabControl1.SelectedTab = Screen.TabPage2
                         Screen.CustomerIDComboBox.SelectedValue = Order.Item1
                         Screen.TabControl1.SelectedTab = Screen.TabPage3
                         Screen.cmbShipTo.SelectedValue = Order.Item2
