@@ -39,7 +39,7 @@ Public Class FiberEntry
             Me.FiberDataSet.Fiber.EnteredByColumn.DefaultValue = MDI.CURRENTUSER
             Me.FiberDataSet.Fiber.EnteredDateColumn.DefaultValue = Now
             Me.FiberBindingSource.AddNew()
-            Me.FiberBindingSource.Position = Me.FiberBindingSource.Count - 1 ' Mono's AddNew leaves Position on the row shown
+            Me.FiberBindingSource.MoveLast() ' Mono's AddNew leaves Position on the row shown
             Me.NameTextBox.Focus()
         Else
             Me.NameTextBox.Focus()

@@ -31,7 +31,7 @@ Public Class PlantEntry
             ' click time, not save time.
             Me.PlantDataSet.Plant.EnteredDateColumn.DefaultValue = Now() 'When adding new record, set EnteredDate to Current Date/Time
             PlantBindingSource.AddNew() 'Set up for add of new Plant
-            PlantBindingSource.Position = PlantBindingSource.Count - 1 ' Mono's AddNew leaves Position on the row shown
+            PlantBindingSource.MoveLast() ' Mono's AddNew leaves Position on the row shown
             NameTextBox.Focus() 'This is the first field the user needs to fill in
         Else
             NameTextBox.Focus()

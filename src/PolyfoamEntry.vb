@@ -33,7 +33,7 @@ Public Class PolyfoamEntry
             Me.BunDataSet.Polyfoam.EnteredByColumn.DefaultValue = MDI.CURRENTUSER
             Me.BunDataSet.Polyfoam.EnteredDateColumn.DefaultValue = Now
             Me.PolyfoamBindingSource.AddNew()
-            Me.PolyfoamBindingSource.Position = Me.PolyfoamBindingSource.Count - 1 ' Mono's AddNew leaves Position on the row shown
+            Me.PolyfoamBindingSource.MoveLast() ' Mono's AddNew leaves Position on the row shown
             NameTextBox.Focus()
         Else
             NameTextBox.Focus()

@@ -27,7 +27,7 @@ Public Class VendorEntry
             Me.VendorDataSet.Vendors.EnteredByColumn.DefaultValue = MDI.CURRENTUSER
             Me.VendorDataSet.Vendors.InActiveColumn.DefaultValue = False
             VendorsBindingSource.AddNew()
-            VendorsBindingSource.Position = VendorsBindingSource.Count - 1 ' Mono's AddNew leaves Position on the row shown
+            VendorsBindingSource.MoveLast() ' Mono's AddNew leaves Position on the row shown
             NameTextBox.Focus()
         Else
             NameTextBox.Focus()
