@@ -101,8 +101,15 @@ Public Class MDI
         Return True
     End Function
 
-    Private Function AskPercent() As Double
-        Return GetValue(InputBox("Percent change as a fraction (0.05 raises prices 5%):", "Price Change"))
+    Private Function AskPercent(ByRef Percent As Double) As Boolean
+        Dim PercentText As String = InputBox("Percent change as a fraction (0.05 raises prices 5%):", "Price Change")
+        If PercentText = "" Then Return False
+        If Not IsNumeric(PercentText) Then
+            MessageBox.Show("Percent field must be numeric.", "Invalid Percent", MessageBoxButtons.OK)
+            Return False
+        End If
+        Percent = CDbl(PercentText)
+        Return True
     End Function
 
     Private Sub ShowChild(Child As Form)
@@ -120,13 +127,13 @@ Public Class MDI
     End Sub
 
     Private Sub ChangeCustomerStylePricesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ChangeCustomerStylePricesToolStripMenuItem.Click
-        Dim CustomerID As Int64 = AskCustomerID("")
-        If CustomerID <> 0 Then ChangeCustomerStylePrice(CustomerID, AskPercent())
+        Dim CustomerID As Int64 = AskCustomerID(""), Percent As Double
+        If CustomerID <> 0 AndAlso AskPercent(Percent) Then ChangeCustomerStylePrice(CustomerID, Percent)
     End Sub
 
     Private Sub ChangePartNumberPricesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ChangePartNumberPricesToolStripMenuItem.Click
-        Dim PartNumber As String = InputBox("Customer part number:", "Change Part Number Prices")
-        If PartNumber <> "" Then ChangeStyleItemPrice(PartNumber, AskPercent())
+        Dim PartNumber As String = InputBox("Customer part number:", "Change Part Number Prices"), Percent As Double
+        If PartNumber <> "" AndAlso AskPercent(Percent) Then ChangeStyleItemPrice(PartNumber, Percent)
     End Sub
 
     Private Sub UpdateStyleCostsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UpdateStyleCostsToolStripMenuItem.Click

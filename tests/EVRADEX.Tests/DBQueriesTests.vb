@@ -123,14 +123,22 @@ Public Class DBQueriesTests
         Dim Nameless As Int64 = NewStyle("", 1)
         NewStyle("Bench", 1)
         Dim Florida As Object = Scalar("SELECT COUNT(*) FROM [AlnoMexFlorida].dbo.Style")
+        Dim Oakline As Int64 = Insert("INSERT INTO Customer (Name, InActive) VALUES ('Oakline Furniture', 0)")
+        Dim Priced As Int64 = NewStyle("Priced", Oakline)
+        Scalar("UPDATE Style SET Cost = 5, Price = 9 WHERE ID = @p0", Priced)
 
         Assert.Empty(MessagesWhile(Sub() Main.DeleteStyleToolStripMenuItem.PerformClick(), DialogResult.None))
         Assert.Empty(MessagesWhile(Sub() Main.CopyStyleToolStripMenuItem.PerformClick(), DialogResult.None, "Bench", Nothing))
         Assert.Empty(MessagesWhile(Sub() Main.CopyStyleToolStripMenuItem.PerformClick(), DialogResult.None, "Bench", "Bench 2", Nothing))
         Assert.Equal("The site must be one of Sherman, Florida, North Carolina, Cleveland, AW.",
             MessagesWhile(Sub() Main.CopyStyleToolStripMenuItem.PerformClick(), DialogResult.None, "Bench", "Bench 2", "Texas").Single())
+        Assert.Empty(MessagesWhile(Sub() Main.ChangeCustomerStylePricesToolStripMenuItem.PerformClick(), DialogResult.None, "Oakline Furniture", Nothing))
+        Assert.Equal(5.0, CDbl(Scalar("SELECT Cost FROM Style WHERE ID = @p0", Priced)))
+        Assert.Equal("Percent field must be numeric.",
+            MessagesWhile(Sub() Main.ChangeCustomerStylePricesToolStripMenuItem.PerformClick(), DialogResult.None, "Oakline Furniture", "ten").Single())
+        Assert.Equal(9.0, CDbl(Scalar("SELECT Price FROM Style WHERE ID = @p0", Priced)))
         Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM Style WHERE ID = @p0", Nameless)))
-        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM Style")))
+        Assert.Equal(3, CInt(Scalar("SELECT COUNT(*) FROM Style")))
         Assert.Equal(Florida, Scalar("SELECT COUNT(*) FROM [AlnoMexFlorida].dbo.Style"))
     End Sub
 
