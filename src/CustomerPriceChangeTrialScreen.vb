@@ -21,6 +21,9 @@ Public Class CustomerPriceChangeTrialScreen
             ' A zero change is turned away, so every preview shows a real increase or decrease.
             If CDbl(Me.txtPercent.Text) <> CDbl(0) Then
                 Me.Cursor = Cursors.WaitCursor
+                ' The report already shown in the viewer is closed and disposed before a new one
+                ' takes its place.
+                ReportViewer.CloseReport()
                 ' The Detailed box wins over the fiber-and-foam box. When Detailed is checked,
                 ' every detailed preview uses StyleQuoteDetailReport, whatever chkFiberFoam says.
                 If chkDetailed.Checked = False Then

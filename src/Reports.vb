@@ -34,8 +34,9 @@ Module Reports
         Text1.Text = CustomerName & " " & StartDate & " - " & EndDate
 
         ' The report object is handed to the viewer and is not closed or disposed here, because
-        ' the viewer still renders from it. Showing another report through this viewer replaces
-        ' this one.
+        ' the viewer still renders from it. Showing another report through this viewer closes and
+        ' disposes this one.
+        ReportViewer.CloseReport()
         ReportViewer.CrystalReportViewer1.ReportSource = T_report
         ReportViewer.MdiParent = MDI
         ReportViewer.Show()
@@ -101,6 +102,7 @@ Module Reports
             End If
 
             'viewer will handle printing only way to set number of copies to print
+            ReportViewer.CloseReport()
             ReportViewer.CrystalReportViewer1.ReportSource = dst
             ReportViewer.MdiParent = MDI
             ReportViewer.Show()
@@ -144,6 +146,7 @@ Module Reports
         ' shows when the report ran, not a date range.
         Text1.Text = Now
 
+        ReportViewer.CloseReport()
         ReportViewer.CrystalReportViewer1.ReportSource = T_report
         ReportViewer.MdiParent = MDI
         ReportViewer.Show()
@@ -176,6 +179,7 @@ Module Reports
         Text1.Text = MDI.COMPANYPHONE
 
         'viewer will handle printing only way to set number of copies to print
+        ReportViewer.CloseReport()
         ReportViewer.CrystalReportViewer1.ReportSource = dst
         ReportViewer.MdiParent = MDI
         ReportViewer.Show()
@@ -195,6 +199,7 @@ Module Reports
 
         dst.SetDataSource(dsReports)
 
+        ReportViewer.CloseReport()
         ReportViewer.CrystalReportViewer1.ReportSource = dst
         ReportViewer.MdiParent = MDI
         ReportViewer.Show()
@@ -231,6 +236,7 @@ Module Reports
         Text1.Text = MDI.COMPANYPHONE
 
         'viewer will handle printing only way to set number of copies to print
+        ReportViewer.CloseReport()
         ReportViewer.CrystalReportViewer1.ReportSource = dst
         ReportViewer.MdiParent = MDI
         ReportViewer.Show()
@@ -773,6 +779,7 @@ Module Reports
         Text1.Text = MDI.COMPANYPHONE
 
         'viewer will handle printing only way to set number of copies to print
+        ReportViewer.CloseReport()
         ReportViewer.CrystalReportViewer1.ReportSource = dst
         ReportViewer.MdiParent = MDI
         ReportViewer.Show()
@@ -840,6 +847,7 @@ Module Reports
         End If
 
         'viewer will handle printing only way to set number of copies to print
+        ReportViewer.CloseReport()
         ReportViewer.CrystalReportViewer1.ReportSource = dst
         ReportViewer.MdiParent = MDI
         ReportViewer.Show()
@@ -890,6 +898,7 @@ Module Reports
 
 
         'viewer will handle printing only way to set number of copies to print
+        ReportViewer.CloseReport()
         ReportViewer.CrystalReportViewer1.ReportSource = dst
         ReportViewer.MdiParent = MDI
         ReportViewer.Show()
@@ -924,6 +933,7 @@ Module Reports
         Text1.Text = MDI.COMPANYPHONE
 
         'viewer will handle printing only way to set number of copies to print
+        ReportViewer.CloseReport()
         ReportViewer.CrystalReportViewer1.ReportSource = dst
         ReportViewer.MdiParent = MDI
         ReportViewer.Show()
@@ -963,6 +973,7 @@ Module Reports
         Text1.Text = MDI.COMPANYPHONE
 
         'viewer will handle printing only way to set number of copies to print
+        ReportViewer.CloseReport()
         ReportViewer.CrystalReportViewer1.ReportSource = dst
         ReportViewer.MdiParent = MDI
         ReportViewer.Show()
@@ -996,6 +1007,7 @@ Module Reports
         Text1 = CType(dst.ReportDefinition.ReportObjects("Company4"), CrystalDecisions.CrystalReports.Engine.TextObject)
         Text1.Text = MDI.COMPANYPHONE
 
+        ReportViewer.CloseReport()
         ReportViewer.CrystalReportViewer1.ReportSource = dst
         ReportViewer.MdiParent = MDI
         ReportViewer.Show()
@@ -1053,6 +1065,7 @@ Module Reports
             dst.Section1.SectionFormat.EnableSuppress = False
         End If
 
+        ReportViewer.CloseReport()
         ReportViewer.CrystalReportViewer1.ReportSource = dst
         ReportViewer.MdiParent = MDI
         ReportViewer.Show()
@@ -1105,6 +1118,7 @@ Module Reports
             dst.Section1.SectionFormat.EnableSuppress = False
         End If
 
+        ReportViewer.CloseReport()
         ReportViewer.CrystalReportViewer1.ReportSource = dst
         ReportViewer.MdiParent = MDI
         ReportViewer.Show()
@@ -1138,6 +1152,7 @@ Module Reports
         Text1 = CType(dst.ReportDefinition.ReportObjects("Company4"), CrystalDecisions.CrystalReports.Engine.TextObject)
         Text1.Text = MDI.COMPANYPHONE
 
+        ReportViewer.CloseReport()
         ReportViewer.CrystalReportViewer1.ReportSource = dst
         ReportViewer.MdiParent = MDI
         ReportViewer.Show()
@@ -1170,6 +1185,7 @@ Module Reports
         Text1 = CType(dst.ReportDefinition.ReportObjects("Company4"), CrystalDecisions.CrystalReports.Engine.TextObject)
         Text1.Text = MDI.COMPANYPHONE
 
+        ReportViewer.CloseReport()
         ReportViewer.CrystalReportViewer1.ReportSource = dst
         ReportViewer.MdiParent = MDI
         ReportViewer.Show()
@@ -1203,6 +1219,7 @@ Module Reports
         Text1 = CType(dst.ReportDefinition.ReportObjects("Company4"), CrystalDecisions.CrystalReports.Engine.TextObject)
         Text1.Text = MDI.COMPANYPHONE
 
+        ReportViewer.CloseReport()
         ReportViewer.CrystalReportViewer1.ReportSource = dst
         ReportViewer.MdiParent = MDI
         ReportViewer.Show()
@@ -1236,6 +1253,7 @@ Module Reports
         Text1.Text = MDI.COMPANYPHONE
 
         'viewer will handle printing only way to set number of copies to print
+        ReportViewer.CloseReport()
         ReportViewer.CrystalReportViewer1.ReportSource = dst
         ReportViewer.MdiParent = MDI
         ReportViewer.Show()
@@ -1271,6 +1289,7 @@ Module Reports
         Text1.Text = MDI.COMPANYPHONE
 
         'viewer will handle printing only way to set number of copies to print
+        ReportViewer.CloseReport()
         ReportViewer.CrystalReportViewer1.ReportSource = dst
         ReportViewer.MdiParent = MDI
         ReportViewer.Show()
@@ -1302,6 +1321,7 @@ Module Reports
 
 
         'viewer will handle printing only way to set number of copies to print
+        ReportViewer.CloseReport()
         ReportViewer.CrystalReportViewer1.ReportSource = dst
         ReportViewer.MdiParent = MDI
         ReportViewer.Show()
@@ -1331,6 +1351,7 @@ Module Reports
 
 
         'viewer will handle printing only way to set number of copies to print
+        ReportViewer.CloseReport()
         ReportViewer.CrystalReportViewer1.ReportSource = dst
         ReportViewer.MdiParent = MDI
         ReportViewer.Show()
@@ -1360,6 +1381,7 @@ Module Reports
 
 
         'viewer will handle printing only way to set number of copies to print
+        ReportViewer.CloseReport()
         ReportViewer.CrystalReportViewer1.ReportSource = dst
         ReportViewer.MdiParent = MDI
         ReportViewer.Show()
@@ -1392,6 +1414,7 @@ Module Reports
 
 
         'viewer will handle printing only way to set number of copies to print
+        ReportViewer.CloseReport()
         ReportViewer.CrystalReportViewer1.ReportSource = dst
         ReportViewer.MdiParent = MDI
         ReportViewer.Show()
@@ -1439,6 +1462,7 @@ Module Reports
 
 
         'viewer will handle printing only way to set number of copies to print
+        ReportViewer.CloseReport()
         ReportViewer.CrystalReportViewer1.ReportSource = dst
         ReportViewer.MdiParent = MDI
         ReportViewer.Show()
@@ -1473,6 +1497,7 @@ Module Reports
 
 
         'viewer will handle printing only way to set number of copies to print
+        ReportViewer.CloseReport()
         ReportViewer.CrystalReportViewer1.ReportSource = dst
         ReportViewer.MdiParent = MDI
         ReportViewer.Show()
