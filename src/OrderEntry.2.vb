@@ -231,7 +231,7 @@ Partial Public Class OrderEntry
                 End If
             ElseIf msgBoxResult = Windows.Forms.DialogResult.No Then
                 ' Choosing No discards the pending order changes before a new order is added.
-                OrdersDataSet.Orders.RejectChanges()
+                OrdersDataSet.RejectChanges()
                 NewOrder()
                 OrdersItemsDataGridView.ReadOnly = False
             End If
@@ -245,7 +245,7 @@ Partial Public Class OrderEntry
 
     Private Sub btnInsert_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnInsert.Click
         If cmbStyle.Text <> "" And _
-           txtQty.Text <> "" Then
+           txtQty.Text <> "" And IsNumeric(txtQty.Text) Then
 
             ' Quantity must be numeric and a customer must be selected, since both values pass
             ' through CLng.
