@@ -89,7 +89,7 @@ Partial Public Class OrderEntry
     For i = 0 To OrdersItemsDataGridView.RowCount - 1
       ' Cells 9 and 11 are read by position, so moving grid columns changes what is summed.
       Subtotal += CDbl(OrdersItemsDataGridView.Rows(i).Cells(9).Value)
-      TotalCost += CDbl(OrdersItemsDataGridView.Rows(i).Cells(11).Value)
+      If Not IsDBNull(OrdersItemsDataGridView.Rows(i).Cells(11).Value) Then TotalCost += CDbl(OrdersItemsDataGridView.Rows(i).Cells(11).Value)
     Next
 
     SubtotalTextBox.Text = Format(Subtotal, "$#,##0.00")
@@ -126,8 +126,10 @@ Partial Public Class OrderEntry
             OrdersItemsDataGridView.CurrentRow.Cells(9).Value = OrdersItemsDataGridView.CurrentRow.Cells(6).Value * _
                 OrdersItemsDataGridView.CurrentRow.Cells(7).Value * OrdersItemsDataGridView.CurrentRow.Cells(8).Value
 
-            OrdersItemsDataGridView.CurrentRow.Cells(11).Value = OrdersItemsDataGridView.CurrentRow.Cells(6).Value * _
-            OrdersItemsDataGridView.CurrentRow.Cells(7).Value * OrdersItemsDataGridView.CurrentRow.Cells(10).Value
+            If IsNumeric(OrdersItemsDataGridView.CurrentRow.Cells(10).Value) Then
+              OrdersItemsDataGridView.CurrentRow.Cells(11).Value = OrdersItemsDataGridView.CurrentRow.Cells(6).Value * _
+              OrdersItemsDataGridView.CurrentRow.Cells(7).Value * OrdersItemsDataGridView.CurrentRow.Cells(10).Value
+            End If
           End If
         End If
         Processing = False

@@ -121,11 +121,13 @@ Public Class OrdersTests
     End Sub
 
     <Fact>
-    Public Sub AnOrderOpenedFromTheNavigatorMovesALineUp()
+    Public Sub AnOrderOpenedFromTheNavigatorMovesALineUpAndDropsEditsNotSaved()
         UseNewDatabase()
         Dim ShipTo As Int64
         Dim Customer As Int64 = NewCustomer(ShipTo)
         Dim Order As Int64 = NewOrder(Customer, Now, NewStyle(Customer, "Sofa 100", "Seat", 10, 1, False), NewStyle(Customer, "Chair 200", "Back", 5, 1, False))
+        ' A line stored without a cost.
+        Scalar("UPDATE OrdersItems SET CostEach = NULL, CostExt = NULL WHERE StyleName = 'Chair 200'")
         Using Navigator As Global.EVRADEX.OrderNavigator = OpenNavigator()
             SelectOrder(Navigator, Order)
             Raise(Navigator, "OrdersDataGridView_CellDoubleClick", New DataGridViewCellEventArgs(1, Navigator.OrdersDataGridView.CurrentRow.Index))
@@ -137,9 +139,20 @@ Public Class OrdersTests
                 Grid.Rows(1).Selected = True
                 Assert.Empty(MessagesWhile(Sub() Screen.btnUp.PerformClick()))
                 Assert.Equal("Chair 200", Grid.Rows(0).Cells(3).Value)
+
+                ' A quantity edited, then New answered No: the edit is not saved with the next order.
+                Grid.CurrentCell = Grid.Rows(0).Cells(6)
+                Grid.Rows(0).Cells(6).Value = 7
+                Assert.Single(MessagesWhile(Sub() Screen.btnNew.PerformClick(), DialogResult.No))
+                Screen.TabControl1.SelectedTab = Screen.TabPage2
+                Screen.CustomerIDComboBox.SelectedValue = Customer
+                Screen.TabControl1.SelectedTab = Screen.TabPage3
+                Screen.cmbShipTo.SelectedValue = ShipTo
+                Screen.btnSave.PerformClick()
             End Using
         End Using
-        Assert.Equal({"Chair 200", "Sofa 100"}, Table("SELECT StyleName FROM OrdersItems WHERE OrderID = @p0 ORDER BY ItemNumber", Order).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))))
+        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM Orders")))
+        Assert.Equal({"Chair 200 2", "Sofa 100 2"}, Table("SELECT StyleName, Quantity FROM OrdersItems WHERE OrderID = @p0 ORDER BY ItemNumber", Order).Rows.Cast(Of DataRow)().Select(Function(r) r(0) & " " & r(1)))
     End Sub
 
     <Fact>
