@@ -5,9 +5,9 @@ Public Class OrderNavigator
 
     Private Sub OrderNavigator_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         FillStyleComboBox()
-        ' The start is set seven days back at 00:00:01 and the end to today at 23:59:59, so whole
+        ' The start is set seven days back at 00:00:00 and the end to today at 23:59:59, so whole
         ' days are covered. Run on a Friday, the list spans the previous Friday through today.
-        dtStart.Value = Strings.Format(DateAdd(DateInterval.Day, -7, Now()), "MM/dd/yyyy") & " 00:00:01"
+        dtStart.Value = Strings.Format(DateAdd(DateInterval.Day, -7, Now()), "MM/dd/yyyy") & " 00:00:00"
         dtEnd.Value = Strings.Format(Now(), "MM/dd/yyyy") & " 23:59:59"
         ' Orders and their items are filled with the same range. OrdersItemsBindingSource shows
         ' children through FK_Orders_OrdersItems, so items whose order was not loaded never
@@ -77,7 +77,7 @@ Public Class OrderNavigator
         If ValidatePermission("Close Order") Then
             ' Cells(5) is Status. Only orders still at MDI.ORDERSTATUSDEFAULT can be closed;
             ' otherwise the click does nothing and shows no message.
-            If OrdersDataGridView.CurrentRow.Cells(5).Value.ToString = MDI.ORDERSTATUSDEFAULT Then
+            If OrdersDataGridView.CurrentRow IsNot Nothing AndAlso OrdersDataGridView.CurrentRow.Cells(5).Value.ToString = MDI.ORDERSTATUSDEFAULT Then
                 Dim result As DialogResult = MessageBox.Show("Are you sure you want to close the selected Order?", "Close Confirmation", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                 If result = Windows.Forms.DialogResult.Yes Then
                     CloseOrder(OrdersDataGridView.CurrentRow.Cells(0).Value)
@@ -92,7 +92,7 @@ Public Class OrderNavigator
     Private Sub btnDeleteOrder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeleteOrder.Click
         If ValidatePermission("Delete Order") Then
             Dim result As DialogResult = MessageBox.Show("Are you sure you want to DELETE the selected Order? This will also delete the invoice and payments. This operation cannot be undone.", "DELETE Confirmation", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-            If result = Windows.Forms.DialogResult.Yes Then
+            If result = Windows.Forms.DialogResult.Yes AndAlso OrdersDataGridView.CurrentRow IsNot Nothing Then
                 ' Both calls take the same order ID from Cells(0). RefreshGrid then drops the
                 ' deleted row.
                 DBQueries.CoilCushionsDeleteOrder(OrdersDataGridView.CurrentRow.Cells(0).Value)
@@ -106,12 +106,14 @@ Public Class OrderNavigator
 
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         If ValidatePermission("Print Order") Then
-            OrderPrintScreen.MdiParent = MDI
-            OrderPrintScreen.Show()
-            OrderPrintScreen.SetOrderID(DirectCast(OrdersDataGridView.CurrentRow.Cells(0).Value, Long))
-            ' This form stays disabled while the print screen is used; nothing in this class
-            ' enables it again.
-            Enabled = False
+            If OrdersDataGridView.CurrentRow IsNot Nothing Then
+                OrderPrintScreen.MdiParent = MDI
+                OrderPrintScreen.Show()
+                OrderPrintScreen.SetOrderID(DirectCast(OrdersDataGridView.CurrentRow.Cells(0).Value, Long))
+                ' This form stays disabled while the print screen is used; nothing in this class
+                ' enables it again.
+                Enabled = False
+            End If
         Else
             MessageBox.Show("You do not have permission to Print an Order.", "Permission Denied", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End If

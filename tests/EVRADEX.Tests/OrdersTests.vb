@@ -200,6 +200,12 @@ Public Class OrdersTests
             Shown = MessagesWhile(Sub() Navigator.btnDeleteOrder.PerformClick(), DialogResult.Yes)
             Assert.StartsWith("Are you sure you want to DELETE the selected Order?", Shown.Single())
             Assert.Empty(ListedOrders(Navigator))
+
+            ' With no order listed, the order buttons do nothing.
+            Assert.Empty(MessagesWhile(Sub() Navigator.btnCloseOrder.PerformClick()))
+            MessagesWhile(Sub() Navigator.btnDeleteOrder.PerformClick(), DialogResult.Yes)
+            Navigator.btnPrint.PerformClick()
+            Assert.True(Navigator.Enabled)
         End Using
         Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM Orders")))
         Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM OrdersItems")))
