@@ -333,7 +333,7 @@ Partial Class OrderPrintScreen
         '
         'cmbLParts
         '
-        Me.cmbLParts.DataBindings.Add(New System.Windows.Forms.Binding("SelectedItem", Me.PrinterSetupBindingSource, "PSPartsPrinter", True))
+        Me.cmbLParts.DataBindings.Add(New System.Windows.Forms.Binding("SelectedItem", Me.PrinterSetupBindingSource, "LPartsPrinter", True))
         Me.cmbLParts.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbLParts.FormattingEnabled = True
         Me.cmbLParts.Location = New System.Drawing.Point(339, 348)
