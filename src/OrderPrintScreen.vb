@@ -69,7 +69,7 @@ Public Class OrderPrintScreen
             ' repeats for every document below.
             iError = CutSheetsReportPrint("ALL", OrderID, CLng(txtCSAll.Text), cmbCSAll.Text, chkCSAll.Checked, IIf(chkCSAllPDF.Checked, OrderID & "-1.pdf", ""))
         Loop While (Not (iError >= 0) And Not (count > MaxTries))
-        If count > MaxTries Then
+        If iError < 0 Then
             MsgBox("The reports failed to print " & count & " times.")
         End If
         If ((iError = 1) And chkCSAllPDF.Checked) Then
@@ -84,7 +84,7 @@ Public Class OrderPrintScreen
             count = count + 1
             iError = CutSheetsReportPrint("CUSHIONS", OrderID, CLng(txtCSCushions.Text), cmbCSCushions.Text, chkCSCushions.Checked, IIf(chkCSCushionsPDF.Checked, OrderID & "-2.pdf", ""))
         Loop While (Not (iError >= 0) And Not (count > MaxTries))
-        If count > MaxTries Then
+        If iError < 0 Then
             MsgBox("The reports failed to print " & count & " times.")
         End If
         If ((iError = 1) And chkCSCushionsPDF.Checked) Then
@@ -96,7 +96,7 @@ Public Class OrderPrintScreen
             count = count + 1
             iError = CutSheetsReportPrint("GLUE", OrderID, CLng(txtCSGlue.Text), cmbCSGlue.Text, chkCSGlue.Checked, IIf(chkCSGluePDF.Checked, OrderID & "-3.pdf", ""))
         Loop While (Not (iError >= 0) And Not (count > MaxTries))
-        If count > MaxTries Then
+        If iError < 0 Then
             MsgBox("The reports failed to print " & count & " times.")
         End If
         If ((iError = 1) And chkCSGluePDF.Checked) Then
@@ -108,7 +108,7 @@ Public Class OrderPrintScreen
             count = count + 1
             iError = CutSheetsReportPrint("FIBER", OrderID, CLng(txtCSFiber.Text), cmbCSFiber.Text, chkCSFIber.Checked, IIf(chkCSFIberPDF.Checked, OrderID & "-4.pdf", ""))
         Loop While (Not (iError >= 0) And Not (count > MaxTries))
-        If count > MaxTries Then
+        If iError < 0 Then
             MsgBox("The reports failed to print " & count & " times.")
         End If
         If ((iError = 1) And chkCSFIberPDF.Checked) Then
@@ -120,7 +120,7 @@ Public Class OrderPrintScreen
             count = count + 1
             iError = CutSheetsReportPrint("PARTS", OrderID, CLng(txtCSParts.Text), cmbCSParts.Text, chkCSParts.Checked, IIf(chkCSPartsPDF.Checked, OrderID & "-5.pdf", ""))
         Loop While (Not (iError >= 0) And Not (count > MaxTries))
-        If count > MaxTries Then
+        If iError < 0 Then
             MsgBox("The reports failed to print " & count & " times.")
         End If
         If ((iError = 1) And chkCSPartsPDF.Checked) Then
@@ -135,7 +135,7 @@ Public Class OrderPrintScreen
             ' is printed sixth. The order of aPDFList is the page order of the merged archive.
             iError = CutSheetsReportPrint2("CUSHION PARTS", OrderID, CLng(txtCSCushionParts.Text), cmbCSCushionParts.Text, chkCSCushionParts.Checked, IIf(chkCSCushionPartsPDF.Checked, OrderID & "-16.pdf", ""))
         Loop While (Not (iError >= 0) And Not (count > MaxTries))
-        If count > MaxTries Then
+        If iError < 0 Then
             MsgBox("The reports failed to print " & count & " times.")
         End If
         If ((iError = 1) And chkCSCushionPartsPDF.Checked) Then
@@ -150,7 +150,7 @@ Public Class OrderPrintScreen
             ' own controls.
             iError = ShipperReportPrint("CUSHIONS", OrderID, CLng(txtPSCushions.Text), cmbPSCushions.Text, chkPSCushions.Checked, IIf(chkPSCushionsPDF.Checked, OrderID & "-6.pdf", ""), False)
         Loop While (Not (iError >= 0) And Not (count > MaxTries))
-        If count > MaxTries Then
+        If iError < 0 Then
             MsgBox("The reports failed to print " & count & " times.")
         End If
         If ((iError = 1) And chkPSCushionsPDF.Checked) Then
@@ -162,7 +162,7 @@ Public Class OrderPrintScreen
             count = count + 1
             iError = ShipperReportPrint("PARTS", OrderID, CLng(txtPSParts.Text), cmbPSParts.Text, chkPSParts.Checked, IIf(chkPSPartsPDF.Checked, OrderID & "-7.pdf", ""), False)
         Loop While (Not (iError >= 0) And Not (count > MaxTries))
-        If count > MaxTries Then
+        If iError < 0 Then
             MsgBox("The reports failed to print " & count & " times.")
         End If
         If ((iError = 1) And chkPSPartsPDF.Checked) Then
@@ -176,7 +176,7 @@ Public Class OrderPrintScreen
             ' plain-shipper rows, so changing one quantity or printer changes both.
             iError = ShipperReportPrint("CUSHIONS", OrderID, CLng(txtPSCushions2.Text), cmbPSCushions2.Text, chkPSCushions2.Checked, IIf(chkPSCushionsPDF2.Checked, OrderID & "-14.pdf", ""), True)
         Loop While (Not (iError >= 0) And Not (count > MaxTries))
-        If count > MaxTries Then
+        If iError < 0 Then
             MsgBox("The reports failed to print " & count & " times.")
         End If
         If ((iError = 1) And chkPSCushionsPDF2.Checked) Then
@@ -188,7 +188,7 @@ Public Class OrderPrintScreen
             count = count + 1
             iError = ShipperReportPrint("PARTS", OrderID, CLng(txtPSParts2.Text), cmbPSParts2.Text, chkPSParts2.Checked, IIf(chkPSPartsPDF2.Checked, OrderID & "-15.pdf", ""), True)
         Loop While (Not (iError >= 0) And Not (count > MaxTries))
-        If count > MaxTries Then
+        If iError < 0 Then
             MsgBox("The reports failed to print " & count & " times.")
         End If
         If ((iError = 1) And chkPSPartsPDF2.Checked) Then
@@ -201,7 +201,7 @@ Public Class OrderPrintScreen
             count = count + 1
             iError = ShipperReportPrint("CUSHIONS", OrderID, CLng(txtSFCushions.Text), cmbSFCushions.Text, chkSFCushions.Checked, IIf(chkSFCushionsPDF.Checked, OrderID & "-8.pdf", ""), False)
         Loop While (Not (iError >= 0) And Not (count > MaxTries))
-        If count > MaxTries Then
+        If iError < 0 Then
             MsgBox("The reports failed to print " & count & " times.")
         End If
         If ((iError = 1) And chkSFCushionsPDF.Checked) Then
@@ -213,7 +213,7 @@ Public Class OrderPrintScreen
             count = count + 1
             iError = ShipperReportPrint("PARTS", OrderID, CLng(txtSFParts.Text), cmbSFParts.Text, chkSFParts.Checked, IIf(chkSFPartsPDF.Checked, OrderID & "-9.pdf", ""), False)
         Loop While (Not (iError >= 0) And Not (count > MaxTries))
-        If count > MaxTries Then
+        If iError < 0 Then
             MsgBox("The reports failed to print " & count & " times.")
         End If
         If ((iError = 1) And chkSFPartsPDF.Checked) Then
@@ -225,7 +225,7 @@ Public Class OrderPrintScreen
             count = count + 1
             iError = LabelReportPrint("FIBER", OrderID, CLng(txtLFiber.Text), cmbLFiber.Text, chkLFiber.Checked, IIf(chkLFiberPDF.Checked, OrderID & "-10.pdf", ""))
         Loop While (Not (iError >= 0) And Not (count > MaxTries))
-        If count > MaxTries Then
+        If iError < 0 Then
             MsgBox("The reports failed to print " & count & " times.")
         End If
         If ((iError = 1) And chkLFiberPDF.Checked) Then
@@ -237,7 +237,7 @@ Public Class OrderPrintScreen
             count = count + 1
             iError = LabelReportPrint("PARTS", OrderID, CLng(txtLParts.Text), cmbLParts.Text, chkLParts.Checked, IIf(chkLPartsPDF.Checked, OrderID & "-11.pdf", ""))
         Loop While (Not (iError >= 0) And Not (count > MaxTries))
-        If count > MaxTries Then
+        If iError < 0 Then
             MsgBox("The reports failed to print " & count & " times.")
         End If
         If ((iError = 1) And chkLPartsPDF.Checked) Then
@@ -249,7 +249,7 @@ Public Class OrderPrintScreen
             count = count + 1
             iError = LabelReportPrint("GLUE", OrderID, CLng(txtLGlue.Text), cmbLGlue.Text, chkLGlue.Checked, IIf(chkLGluePDF.Checked, OrderID & "-12.pdf", ""))
         Loop While (Not (iError >= 0) And Not (count > MaxTries))
-        If count > MaxTries Then
+        If iError < 0 Then
             MsgBox("The reports failed to print " & count & " times.")
         End If
         If ((iError = 1) And chkLGluePDF.Checked) Then
@@ -261,7 +261,7 @@ Public Class OrderPrintScreen
             count = count + 1
             iError = InvoiceReportPrint(OrderID, CLng(txtInvoice.Text), cmbInvoice.Text, chkInvoice.Checked, IIf(chkInvoicePDF.Checked, OrderID & "-13.pdf", ""))
         Loop While (Not (iError >= 0) And Not (count > MaxTries))
-        If count > MaxTries Then
+        If iError < 0 Then
             MsgBox("The reports failed to print " & count & " times.")
         End If
         If ((iError = 1) And chkInvoicePDF.Checked) Then
