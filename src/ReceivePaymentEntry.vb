@@ -16,6 +16,7 @@ Public Class ReceivePaymentEntry
         ' Mono lets the focus leave a refused payment; its edit must end before the rows go.
         InvoicePaymentsDataGridView.CancelEdit()
         InvoicePaymentsDataSet.InvoicePayments.Clear()
+        txtPaymentApplied.Text = Format(0, "$#,##0.00")
         InvoicePaymentsTableAdapter.FillByCustomerAndOpen(InvoicePaymentsDataSet.InvoicePayments, CLng(ComboBox1.SelectedValue))
     End Sub
 
@@ -28,7 +29,7 @@ Public Class ReceivePaymentEntry
         If e.ColumnIndex = 7 Then
             Dim paymentTotal As Double = 0
             For i As Integer = 0 To InvoicePaymentsDataGridView.RowCount - 1
-                paymentTotal = paymentTotal + CDbl(InvoicePaymentsDataGridView.Rows(i).Cells(7).Value)
+                If Not IsDBNull(InvoicePaymentsDataGridView.Rows(i).Cells(7).Value) Then paymentTotal = paymentTotal + CDbl(InvoicePaymentsDataGridView.Rows(i).Cells(7).Value)
             Next
             ' A total of 1234.5 shows as "$1,234.50". The dollar sign here is fixed text, unlike
             ' the grid's "C2" columns.
@@ -107,10 +108,10 @@ Public Class ReceivePaymentEntry
         If Not InvoicePaymentsDataGridView.EndEdit() Then Return
 
         If ComboBox1.Text <> "" Then
-            ' Every loaded row is visited, but zero payments are skipped. All saved rows share one
+            ' Every loaded row is visited, but empty and zero payments are skipped. All saved rows share one
             ' date and memo.
             For Each incomingPayment As InvoicePaymentsDataSet.InvoicePaymentsRow In Me.InvoicePaymentsDataSet.InvoicePayments
-                If Convert.ToDouble(incomingPayment.Payment) <> 0 Then
+                If Not incomingPayment.IsPaymentNull AndAlso Convert.ToDouble(incomingPayment.Payment) <> 0 Then
                     DBQueries.CreateInvoicePayment(incomingPayment.ID, DateTimePicker1.Value, incomingPayment.InvoiceNumber, Convert.ToDouble(incomingPayment.Payment), txtMemo.Text)
                 End If
             Next

@@ -187,10 +187,13 @@ Public Class SetupScreensTests
             Dim Grid As DataGridView = Screen.InvoicePaymentsDataGridView
             Assert.Equal(2, Screen.InvoicePaymentsDataSet.InvoicePayments.Count)
             Grid.Rows(0).Cells(7).Value = 60
+            ' A cleared payment cell holds DBNull, as .NET's grid leaves it.
+            Grid.Rows(1).Cells(7).Value = DBNull.Value
             Assert.Equal("$60.00", Screen.txtPaymentApplied.Text)
             Screen.txtMemo.Text = "Check 1001"
             Screen.btnSaveNew.PerformClick()
             Assert.Equal(0, Screen.InvoicePaymentsDataSet.InvoicePayments.Count)
+            Assert.Equal("$0.00", Screen.txtPaymentApplied.Text)
         End Using
         Dim Payment As DataRow = Table("SELECT * FROM InvoicePayments").Rows.Cast(Of DataRow)().Single()
         Assert.Equal(Customer, CLng(Payment("CustomerID")))
