@@ -330,7 +330,14 @@ Module Reports
             Else
                 ret = 0
             End If
-            ' These release calls sit inside the Try, so they run only when nothing above threw.
+        Catch ex As Exception
+            ret = -1
+        Finally
+            ' Assigning the function name in Finally sets the result on every path, including the
+            ' -1 set in Catch.
+            CutSheetsReportPrint = ret
+
+            ' These release calls sit in Finally, so they run on every path.
             dst.Close()
             dst.Dispose()
             dsOrderPrint.Dispose()
@@ -339,13 +346,6 @@ Module Reports
             ' The caller is blocked until the full collection and all pending finalizers have run.
             GC.Collect() ' added these two lines to force release memory
             GC.WaitForPendingFinalizers() ' added these two lines to force release memory
-
-        Catch ex As Exception
-            ret = -1
-        Finally
-            ' Assigning the function name in Finally sets the result on every path, including the
-            ' -1 set in Catch.
-            CutSheetsReportPrint = ret
 
 
         End Try
@@ -413,6 +413,11 @@ Module Reports
             Else
                 ret = 0
             End If
+        Catch ex As Exception
+            ret = -1
+        Finally
+            CutSheetsReportPrint2 = ret
+
             dst.Close()
             dst.Dispose()
             dsOrderPrint.Dispose()
@@ -420,11 +425,6 @@ Module Reports
 
             GC.Collect() ' added these two lines to force release memory
             GC.WaitForPendingFinalizers() ' added these two lines to force release memory
-
-        Catch ex As Exception
-            ret = -1
-        Finally
-            CutSheetsReportPrint2 = ret
 
 
         End Try
@@ -519,6 +519,11 @@ Module Reports
                 'No report to create
                 ret = 0
             End If
+        Catch ex As Exception
+            ret = -1
+        Finally
+            ShipperReportPrint = ret
+
             dst.Close()
             dst.Dispose()
 
@@ -527,11 +532,6 @@ Module Reports
 
             GC.Collect() ' added these two lines to force release memory
             GC.WaitForPendingFinalizers() ' added these two lines to force release memory
-
-        Catch ex As Exception
-            ret = -1
-        Finally
-            ShipperReportPrint = ret
 
 
         End Try
@@ -655,6 +655,11 @@ Module Reports
                 'No report to create
                 ret = 0
             End If
+        Catch ex As Exception
+            ret = -1
+        Finally
+            LabelReportPrint = ret
+
             dst.Close()
             dst.Dispose()
             dsOrderPrint.Dispose()
@@ -665,11 +670,6 @@ Module Reports
 
             GC.Collect() ' added these two lines to force release memory
             GC.WaitForPendingFinalizers() ' added these two lines to force release memory
-
-        Catch ex As Exception
-            ret = -1
-        Finally
-            LabelReportPrint = ret
 
 
         End Try
@@ -741,16 +741,16 @@ Module Reports
                 'No report to create
                 ret = 0
             End If
+        Catch ex As Exception
+            ret = -1
+        Finally
+            InvoiceReportPrint = ret
             dst.Close()
             dst.Dispose()
             dsOrderPrint.Dispose()
             adpOrderPrint.Dispose()
             GC.Collect() ' added these two lines to force release memory
             GC.WaitForPendingFinalizers() ' added these two lines to force release memory
-        Catch ex As Exception
-            ret = -1
-        Finally
-            InvoiceReportPrint = ret
 
 
         End Try
@@ -1476,9 +1476,9 @@ Module Reports
         Dim dst As New CoilCushionSalesReport
 
         ' The time part of both dates is dropped and replaced with fixed times, so the start bound
-        ' is one second after midnight and the end bound is 23:59:59. The colons become the
+        ' is midnight and the end bound is 23:59:59. The colons become the
         ' culture's time separator.
-        adpReports.FillByDate(dsReports.CoilCushionSales, Format(StartDate, "MM/dd/yyyy 00:00:01"), Format(EndDate, "MM/dd/yyyy 23:59:59"))
+        adpReports.FillByDate(dsReports.CoilCushionSales, Format(StartDate, "MM/dd/yyyy 00:00:00"), Format(EndDate, "MM/dd/yyyy 23:59:59"))
 
         dst.SetDataSource(dsReports)
 

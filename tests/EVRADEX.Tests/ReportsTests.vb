@@ -298,19 +298,20 @@ Public Class ReportsTests
         Dim Coil As Int64 = NewItem(StyleID, "Coil Seat", CoilCushion:=True)
         Dim Cover As Int64 = NewItem(StyleID, "Cover", 2)
         Dim Before As Int64 = NewOrder(Acme, #2/29/2024 11:00:00 PM#)
+        Dim Midnight As Int64 = NewOrder(Acme, #3/1/2024#)
         Dim First As Int64 = NewOrder(Acme, #3/1/2024 8:00:00 AM#)
         Dim Last As Int64 = NewOrder(Acme, #3/31/2024 11:00:00 PM#)
         Dim After As Int64 = NewOrder(Acme, #4/1/2024 8:00:00 AM#)
-        For Each OrderID As Int64 In {Before, First, Last, After}
+        For Each OrderID As Int64 In {Before, Midnight, First, Last, After}
             NewLine(OrderID, Coil, 1, "Sofa", 3, 2)
             NewLine(OrderID, Cover, 2, "Sofa", 3, 1)
         Next
 
         Global.EVRADEX.SalesByCoilCushionReportPrint(#3/1/2024#, #3/31/2024#)
         AssertHeading(Shown(), "CoilCushionSalesReport", "03/01/2024 - 03/31/2024")
-        Assert.Equal({CStr(First), CStr(Last)}, Values(Shown(), "CoilCushionSales", "OrderID"))
-        Assert.Equal({"Coil Seat", "Coil Seat"}, Values(Shown(), "CoilCushionSales", "Name"))
-        Assert.Equal({"6", "6"}, Values(Shown(), "CoilCushionSales", "Qty"))
+        Assert.Equal({CStr(Midnight), CStr(First), CStr(Last)}, Values(Shown(), "CoilCushionSales", "OrderID"))
+        Assert.Equal({"Coil Seat", "Coil Seat", "Coil Seat"}, Values(Shown(), "CoilCushionSales", "Name"))
+        Assert.Equal({"6", "6", "6"}, Values(Shown(), "CoilCushionSales", "Qty"))
     End Sub
 
     <Fact>
