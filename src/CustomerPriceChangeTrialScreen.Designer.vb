@@ -173,7 +173,7 @@ Partial Class CustomerPriceChangeTrialScreen
         '
         Me.cmbCustomer.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.SuggestAppend
         Me.cmbCustomer.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.ListItems
-        Me.cmbCustomer.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.CustomerBindingSource, "ID", True))
+        Me.cmbCustomer.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.CustomerBindingSource, "ID", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.cmbCustomer.DataSource = Me.CustomerBindingSource
         Me.cmbCustomer.DisplayMember = "Name"
         Me.cmbCustomer.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
