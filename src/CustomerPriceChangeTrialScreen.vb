@@ -169,7 +169,7 @@ Public Class CustomerPriceChangeTrialScreen
     ''' ClearBeforeFill is True on both adapters, so a refill replaces the rows rather than adding
     ''' to them.
     ''' </summary>
-    Private Sub SalesByCustomerPrintScreen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub CustomerPriceChangeTrialScreen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.CustomerTableAdapter.FillByActive(Me.CustomerDataSet.Customer)
         Me.StyleTableAdapter.FillByActiveOnly(Me.StyleEntryDataSet.Style)
     End Sub

@@ -43,7 +43,7 @@ Public Class StyleQuotePrintScreen
     ''' <summary>
     ''' This loads only active customers and active styles, so inactive ones can never be picked.
     ''' </summary>
-    Private Sub SalesByCustomerPrintScreen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub StyleQuotePrintScreen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.CustomerTableAdapter.FillByActive(Me.CustomerDataSet.Customer)
         Me.StyleTableAdapter.FillByActiveOnly(Me.StyleEntryDataSet.Style)
     End Sub
