@@ -128,12 +128,12 @@ Public Class OrderNavigator
     ''' Finally closes it again on every path.
     ''' </summary>
     Private Sub FillStyleComboBox()
-        Dim ItemsSelectCmd As New SqlClient.SqlCommand
+        Dim StyleNamesCmd As New SqlClient.SqlCommand
         Try
             MDI.DBConn.Open()
-            ItemsSelectCmd.CommandText = "SELECT [Name] FROM Style ORDER BY [Name]"
-            ItemsSelectCmd.Connection = MDI.DBConn
-            Dim Reader As SqlClient.SqlDataReader = ItemsSelectCmd.ExecuteReader
+            StyleNamesCmd.CommandText = "SELECT [Name] FROM Style ORDER BY [Name]"
+            StyleNamesCmd.Connection = MDI.DBConn
+            Dim Reader As SqlClient.SqlDataReader = StyleNamesCmd.ExecuteReader
             ' The empty item goes first because the DropDownList style gives no other way to clear
             ' the style filter.
             cmbStyle.Items.Add("")
@@ -173,14 +173,14 @@ Public Class OrderNavigator
     ''' column 6 the OrderID; the double-click and print handlers read those positions.
     ''' </summary>
     Private Sub LoadLoadSheets(ByVal OrderID As String)
-        Dim ItemsSelectCMD As New SqlClient.SqlCommand
+        Dim LoadSheetsCmd As New SqlClient.SqlCommand
         Try
             ' With an empty ID the grid is not cleared, so rows from the previous order stay
             ' visible.
             If OrderID <> "" Then
                 Cursor.Current = Cursors.WaitCursor
-                ItemsSelectCMD.Connection = MDI.DBConn
-                Dim ReaderItems As SqlClient.SqlDataReader
+                LoadSheetsCmd.Connection = MDI.DBConn
+                Dim LoadSheetsReader As SqlClient.SqlDataReader
                 MDI.DBConn.Open()
                 dgLoadSheets.Rows.Clear()
 
@@ -238,27 +238,27 @@ Public Class OrderNavigator
 
                 ' Sorting by LoadNumber then ID keeps sheets with the same load number in the
                 ' order they were entered.
-                Dim ItemsSelectSQL As String = "SELECT * FROM LoadSheet WHERE OrderID=@OrderID ORDER BY LoadNumber,ID"
+                Dim LoadSheetsSQL As String = "SELECT * FROM LoadSheet WHERE OrderID=@OrderID ORDER BY LoadNumber,ID"
 
                 ' The String ID is sent as a BigInt parameter, so it must hold a whole number.
-                ItemsSelectCMD.Parameters.Add(New SqlParameter("@OrderID", SqlDbType.BigInt)).Value = OrderID
+                LoadSheetsCmd.Parameters.Add(New SqlParameter("@OrderID", SqlDbType.BigInt)).Value = OrderID
 
-                ItemsSelectCMD.CommandText = ItemsSelectSQL
-                ReaderItems = ItemsSelectCMD.ExecuteReader
+                LoadSheetsCmd.CommandText = LoadSheetsSQL
+                LoadSheetsReader = LoadSheetsCmd.ExecuteReader
 
                 Dim newRowIndex As Long
-                While ReaderItems.Read
+                While LoadSheetsReader.Read
                     newRowIndex = dgLoadSheets.Rows.Add()
-                    dgLoadSheets.Rows(newRowIndex).Cells(0).Value = ReaderItems.Item("ID")
-                    dgLoadSheets.Rows(newRowIndex).Cells(1).Value = ReaderItems.Item("LoadDate")
-                    dgLoadSheets.Rows(newRowIndex).Cells(2).Value = ReaderItems.Item("TrailerNumber")
-                    dgLoadSheets.Rows(newRowIndex).Cells(3).Value = ReaderItems.Item("LoadNumber")
-                    dgLoadSheets.Rows(newRowIndex).Cells(4).Value = ReaderItems.Item("EnteredBy") & " - " & ReaderItems.Item("EnteredDate")
-                    dgLoadSheets.Rows(newRowIndex).Cells(5).Value = ReaderItems.Item("EditedBy") & " - " & ReaderItems.Item("EditedDate")
-                    dgLoadSheets.Rows(newRowIndex).Cells(6).Value = ReaderItems.Item("OrderID")
+                    dgLoadSheets.Rows(newRowIndex).Cells(0).Value = LoadSheetsReader.Item("ID")
+                    dgLoadSheets.Rows(newRowIndex).Cells(1).Value = LoadSheetsReader.Item("LoadDate")
+                    dgLoadSheets.Rows(newRowIndex).Cells(2).Value = LoadSheetsReader.Item("TrailerNumber")
+                    dgLoadSheets.Rows(newRowIndex).Cells(3).Value = LoadSheetsReader.Item("LoadNumber")
+                    dgLoadSheets.Rows(newRowIndex).Cells(4).Value = LoadSheetsReader.Item("EnteredBy") & " - " & LoadSheetsReader.Item("EnteredDate")
+                    dgLoadSheets.Rows(newRowIndex).Cells(5).Value = LoadSheetsReader.Item("EditedBy") & " - " & LoadSheetsReader.Item("EditedDate")
+                    dgLoadSheets.Rows(newRowIndex).Cells(6).Value = LoadSheetsReader.Item("OrderID")
                 End While
 
-                ReaderItems.Close()
+                LoadSheetsReader.Close()
 
                 dgLoadSheets.AutoResizeColumns()
 
