@@ -567,7 +567,7 @@ Module Reports
                 adpOrderPrint.FillForLabelReportParts(dsOrderPrint.OrderPrint, OrderID)
             End If
 
-            Dim TotalQty1, QtyPerBundle1, NoOrPerSet1, BundleQty As Long
+            Dim TotalQty1, QtyPerBundle1, Bundle, BundleQty As Long
             Dim NumberOfBundles As Short
             Dim orderRow As OrderPrintDataSet.OrderPrintRow
 
@@ -591,7 +591,7 @@ Module Reports
 
                     ' ImportRow copies the row with its current values, so each copy made in this
                     ' loop carries the full QtyPerBundle.
-                    For NoOrPerSet1 = 1 To NumberOfBundles
+                    For Bundle = 1 To NumberOfBundles
                         'create new row in duplicate style listing table
 
                         dsOrderPrint2.OrderPrint.ImportRow(orderRow)
