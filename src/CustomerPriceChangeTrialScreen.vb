@@ -19,7 +19,7 @@ Public Class CustomerPriceChangeTrialScreen
         ' user types must match the machine settings.
         If IsNumeric(Me.txtPercent.Text) Then
             ' A zero change is turned away, so every preview shows a real increase or decrease.
-            If CDbl(Me.txtPercent.Text) <> CDbl(0) Then
+            If CDbl(Me.txtPercent.Text) <> 0 Then
                 Me.Cursor = Cursors.WaitCursor
                 ' The report already shown in the viewer is closed and disposed before a new one
                 ' takes its place.

@@ -332,7 +332,7 @@ Partial Public Class OrderEntry
   Private Sub OrderEntry_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles _
         Me.KeyPress
     ' Enter moves focus like Tab.
-    If e.KeyChar = Chr(13) Then
+    If e.KeyChar = ControlChars.Cr Then
       SendKeys.Send(vbTab)
     End If
   End Sub
