@@ -108,8 +108,8 @@ Public Class ReceivePaymentEntry
         If Not InvoicePaymentsDataGridView.EndEdit() Then Return
 
         If ComboBox1.Text <> "" Then
-            ' Every loaded row is visited, but empty and zero payments are skipped. All saved rows share one
-            ' date and memo.
+            ' Every loaded row is visited, but empty and zero payments are skipped. All saved rows
+            ' share one date and memo.
             For Each incomingPayment As InvoicePaymentsDataSet.InvoicePaymentsRow In Me.InvoicePaymentsDataSet.InvoicePayments
                 If Not incomingPayment.IsPaymentNull AndAlso Convert.ToDouble(incomingPayment.Payment) <> 0 Then
                     DBQueries.CreateInvoicePayment(incomingPayment.ID, DateTimePicker1.Value, incomingPayment.InvoiceNumber, Convert.ToDouble(incomingPayment.Payment), txtMemo.Text)
