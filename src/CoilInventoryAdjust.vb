@@ -165,6 +165,7 @@ Public Class CoilInventoryAdjust
         Catch ex As Exception
             MessageBox.Show(ex.ToString)
         Finally
+            MDI.DBConn.Close()
         End Try
     End Sub
 End Class

@@ -138,6 +138,15 @@ Public Class SetupScreensTests
         End Using
         Dim Stock As DataTable = Table("SELECT Name, Qty FROM CoilInventory ORDER BY Name")
         Assert.Equal({"Coil A 7", "Coil B 24", "Coil C 7"}, Stock.Rows.Cast(Of DataRow)().Select(Function(Row) Row("Name") & " " & CDbl(Row("Qty"))))
+
+        ' A database error during Save is shown and still closes the shared connection.
+        Using Screen As New Global.EVRADEX.CoilInventoryAdjust
+            Screen.Show()
+            Scalar("DROP TABLE CoilInventory")
+            Screen.DataGridView1.Rows(0).Cells(2).Value = 1
+            Assert.Single(MessagesWhile(Sub() Screen.btnSave.PerformClick()))
+            Assert.Equal(ConnectionState.Closed, Main.DBConn.State)
+        End Using
     End Sub
 
     <Fact>
