@@ -589,6 +589,7 @@ Module DBQueries
         Catch ex As Exception
             MessageBox.Show("Error connecting to Database. Check network connection and try again.", "Error Connecting To DB", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Finally
+            MDI.DBConn.Close()
         End Try
     End Sub
 
@@ -613,6 +614,7 @@ Module DBQueries
         Catch ex As Exception
             MessageBox.Show("Error connecting to Database. Check network connection and try again.", "Error Connecting To DB", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Finally
+            MDI.DBConn.Close()
         End Try
     End Sub
     ''' <summary>

@@ -96,6 +96,13 @@ Public Class DBQueriesTests
         Assert.Equal(9.45F, CSng(Scalar("SELECT Price FROM StyleItems WHERE ID = @p0", Item)))
         Assert.Equal(9.0F, CSng(Scalar("SELECT Price FROM StyleItems WHERE StyleID = @p0", Theirs)))
         Assert.Equal(9.0, CDbl(Scalar("SELECT Price FROM Style WHERE ID = @p0", Theirs)))
+
+        ' A database error in either price update is shown and still closes the shared connection.
+        Scalar("DROP TABLE StyleItems")
+        For Each Change As Action In {Sub() Global.EVRADEX.ChangeCustomerStylePrice(7, 0.05), Sub() Global.EVRADEX.ChangeStyleItemPrice("P-1", 0.05)}
+            Assert.Equal("Error connecting to Database. Check network connection and try again.", MessagesWhile(Change).Single())
+            Assert.Equal(ConnectionState.Closed, Main.DBConn.State)
+        Next
     End Sub
 
     <Fact>
