@@ -133,6 +133,7 @@ Public Class LoadSheetEntryEdit
         Catch ex As Exception
             MessageBox.Show(ex.ToString)
         Finally
+            MDI.DBConn.Close()
         End Try
     End Sub
 

@@ -248,6 +248,13 @@ Public Class OrdersTests
         End Using
         Assert.Equal("TR-8", Table("SELECT TrailerNumber FROM LoadSheet").Rows.Cast(Of DataRow)().Single()(0))
         Assert.Equal("2:1", Loaded())
+
+        ' A database error while the order is read is shown and still closes the shared connection.
+        Scalar("DROP TABLE Customer")
+        Using Sheet As Global.EVRADEX.LoadSheetEntryEdit = Forms.LoadSheetEntryEdit
+            Assert.Single(MessagesWhile(Sub() Sheet.LoadOrder(CStr(Order))))
+            Assert.Equal(ConnectionState.Closed, Main.DBConn.State)
+        End Using
     End Sub
 
     <Fact>
